@@ -1,0 +1,142 @@
+''' <summary>
+''' Einer gleich zwei (Regeltext nicht greifbar; gespielt nach dem Titel): Jeder Spieler würfelt in
+''' sechs Runden je einmal mit drei Würfeln. Ist ein Würfel gleich der Summe der beiden anderen
+''' (z. B. 2-3-5), bekommt er dessen Augenzahl gutgeschrieben. Die höchste Punktzahl gewinnt, bei
+''' Gleichstand der frühere Spieler.
+''' </summary>
+Public Class Spiel1_2
+    Dim Reihe As Integer
+    Public Spielzeit As Integer
+    Public Gewinner As Integer
+    Public Spieler As Integer
+    Public Gegner As Integer
+    Public Spielername(15) As String
+    Dim xNeigung1 As Integer, xNeigung2 As Integer, xNeigung3 As Integer, xSchritt As Integer
+    Dim Wurf1 As Integer, Wurf2 As Integer, Wurf3 As Integer
+    Dim Punkte(15) As Integer, Runde As Integer
+    Const Runden As Integer = 6
+
+    Private Sub Spiel1_2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Reihe 0, damit der erste Aufruf von NächsterSpieler bei Spieler 1 beginnt.
+        Reihe = 0
+        Runde = 1
+        Spielzeit = 0
+        Gewinner = 0
+        For i = 1 To 15
+            Punkte(i) = 0
+        Next
+        NächsterSpieler()
+    End Sub
+
+    Sub NächsterSpieler()
+        Reihe = Reihe + 1
+        If Reihe > Spieler + Gegner Then
+            Reihe = 1
+            Runde = Runde + 1
+            If Runde > Runden Then
+                Auswertung()
+                Exit Sub
+            End If
+        End If
+
+        SpielerDatenAnzeigen()
+        ' Menschen warten auf den Knopf, Computerspieler würfeln sofort.
+        If Reihe <= Spieler Then
+            Button2.Enabled = True
+            Timer2.Enabled = False
+        Else
+            Button2.Enabled = False
+            Timer2.Enabled = True
+            Würfeln()
+        End If
+    End Sub
+
+    Sub SpielerDatenAnzeigen()
+        Label1.Text = Spielername(Reihe)
+        Label2.Text = "Runde: " & Runde & " von " & Runden
+        Label3.Text = "Punkte: " & Punkte(Reihe)
+        Label4.Text = ""
+        For i = 1 To Spieler + Gegner
+            Label4.Text = Label4.Text & Spielername(i) & ": " & Punkte(i) & vbCrLf
+        Next
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Würfeln()
+    End Sub
+
+    Sub Würfeln()
+        Button2.Enabled = False
+        Timer2.Enabled = True
+        PictureBox1.Left = 96
+        PictureBox1.Top = 262
+        PictureBox2.Left = 134
+        PictureBox2.Top = 262
+        PictureBox3.Left = 172
+        PictureBox3.Top = 262
+        ' So bleibt jeder Würfel zwischen 0 und 268 in der 300 breiten Würfelfläche.
+        xNeigung1 = Zufallszahl(-96, 172)
+        xNeigung2 = Zufallszahl(-134, 134)
+        xNeigung3 = Zufallszahl(-172, 96)
+        xSchritt = 0
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        xSchritt = xSchritt + 1
+        ' Schritte 1 bis 26 bewegen die Würfel, 27 wertet aus, bis 37 bleibt das Ergebnis stehen.
+        Select Case xSchritt
+            Case 1 To 26
+                Wurf1 = Zufallszahl(1, 6)
+                PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                PictureBox1.Top = PictureBox1.Top - 10
+                PictureBox1.Left = 96 + xNeigung1 / 26 * xSchritt
+                Wurf2 = Zufallszahl(1, 6)
+                PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                PictureBox2.Top = PictureBox2.Top - 8
+                PictureBox2.Left = 134 + xNeigung2 / 26 * xSchritt
+                Wurf3 = Zufallszahl(1, 6)
+                PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                PictureBox3.Top = PictureBox3.Top - 6
+                PictureBox3.Left = 172 + xNeigung3 / 26 * xSchritt
+            Case 27
+                WurfAuswertung()
+            Case 37
+                Timer1.Enabled = False
+                NächsterSpieler()
+        End Select
+    End Sub
+
+    Sub WurfAuswertung()
+        ' Nur der größte Würfel kann die Summe der beiden anderen sein: 1-1-2 gibt 2, 3-3-6 gibt 6.
+        Dim Groß As Integer = Math.Max(Wurf1, Math.Max(Wurf2, Wurf3))
+        If Groß * 2 = Wurf1 + Wurf2 + Wurf3 Then
+            Punkte(Reihe) = Punkte(Reihe) + Groß
+        End If
+        SpielerDatenAnzeigen()
+    End Sub
+
+    Sub Auswertung()
+        Dim Best As Integer = 1
+        Timer2.Enabled = False
+        ' Nur eine echt höhere Punktzahl übernimmt die Führung, Gleichstand geht an den früheren.
+        For i = 2 To Spieler + Gegner
+            If Punkte(i) > Punkte(Best) Then Best = i
+        Next
+        ' Gewinner vor Close setzen, sonst bricht der Closing-Handler ab.
+        Gewinner = Best
+        MsgBox("Der Gewinner dieses Spiels ist: " & Spielername(Gewinner))
+        Me.Close()
+    End Sub
+
+    Private Sub Spiel1_2_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If Gewinner = 0 Then
+            MsgBox("Das Spiel wird erst beendet, sobald ein Gewinner feststeht.")
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+        Spielzeit = Spielzeit + 1
+    End Sub
+End Class

@@ -1,0 +1,130 @@
+' Marlechen vorwärts: Jeder Spieler hat nacheinander sechs Würfe. Ein Wurf trifft, wenn seine
+' Augenzahl der Wurfnummer entspricht (1. Wurf: 1 – 2. Wurf: 2 – usw.); die Augen der Treffer
+' werden zusammengezählt. Die höchste Summe gewinnt, bei Gleichstand der frühere Spieler.
+Public Class SpielMarlechen1
+    Public Gewinner As Integer
+    Public Spieler As Integer, Gegner As Integer
+    Public SpielerName(15) As String
+    Public SpielZeit As Integer
+    Dim Reihe As Integer, Versuch As Integer
+    Dim xNeigung As Integer, xSchritt As Integer, Wurf As Integer
+    Dim Punkte(15) As Integer
+
+    Private Sub SpielMarlechen1_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' Versuch 6 lässt den ersten Aufruf von NächsterSpieler zum ersten Spieler weitergehen.
+        Reihe = 0
+        Versuch = 6
+        SpielZeit = 0
+        Gewinner = 0
+        For i = 1 To 15
+            Punkte(i) = 0
+        Next i
+        Call NächsterSpieler()
+    End Sub
+
+    ' Die Augenzahl, die beim laufenden Wurf treffen würde.
+    Function Gesucht() As Integer
+        Gesucht = Versuch
+    End Function
+
+    Sub NächsterSpieler()
+        Versuch = Versuch + 1
+        ' Nach sechs Würfen ist der nächste Spieler dran, nach dem letzten wird ausgewertet.
+        If Versuch > 6 Then
+            Versuch = 1
+            Reihe = Reihe + 1
+            If Reihe > Spieler + Gegner Then
+                Call Auswertung()
+                Exit Sub
+            End If
+        End If
+
+        Call SpielerdatenAnzeigen()
+
+        If Reihe <= Spieler Then
+            Button1.Enabled = True
+            Timer2.Enabled = False
+        Else
+            Call Würfeln()
+        End If
+    End Sub
+
+    Sub SpielerdatenAnzeigen()
+        Label1.Text = SpielerName(Reihe)
+        Label2.Text = "Wurf: " & Versuch & " – gesucht: " & Gesucht()
+        Label3.Text = "Punkte: " & Punkte(Reihe)
+        ListBox1.Items.Clear()
+        For i = 1 To Spieler + Gegner
+            ListBox1.Items.Add(SpielerName(i) & ": " & Punkte(i))
+        Next i
+    End Sub
+
+    Sub Würfeln()
+        Button1.Enabled = False
+        PictureBox1.Left = 134
+        PictureBox1.Top = 262
+        xNeigung = Zufallszahl(-134, 134)
+        xSchritt = 0
+        Timer1.Enabled = True
+        Timer2.Enabled = True
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        xSchritt = xSchritt + 1
+        ' Schritte 1 bis 26 heben den Würfel, 27 bis 36 lassen ihn liegen, Schritt 37 wertet aus.
+        Select Case xSchritt
+            Case 1 To 26
+                Wurf = Zufallszahl(1, 6)
+                PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
+                PictureBox1.Top = PictureBox1.Top - 10
+                PictureBox1.Left = 134 + (xNeigung / 26) * xSchritt
+            Case 37
+                Timer1.Enabled = False
+                Call Wurfauswertung()
+        End Select
+    End Sub
+
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+        SpielZeit = SpielZeit + 1
+    End Sub
+
+    Sub Wurfauswertung()
+        If Wurf = Gesucht() Then Punkte(Reihe) = Punkte(Reihe) + Wurf
+        Call SpielerdatenAnzeigen()
+        Call NächsterSpieler()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Call Würfeln()
+    End Sub
+
+    Private Sub SpielMarlechen1_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If Gewinner = 0 Then
+            MsgBox("Das Spiel wird erst beendet, sobald ein Gewinner feststeht.")
+            e.Cancel = True
+        End If
+    End Sub
+
+    Sub Auswertung()
+        Dim Best As Integer, BestPunkte As Integer
+        Best = 0
+        BestPunkte = -1
+
+        Timer1.Enabled = False
+        Timer2.Enabled = False
+
+        ' Nur eine echt höhere Summe übernimmt die Führung, so gewinnt bei Gleichstand der frühere
+        ' Spieler, auch wenn niemand getroffen hat.
+        For i = 1 To Spieler + Gegner
+            If Punkte(i) > BestPunkte Then
+                BestPunkte = Punkte(i)
+                Best = i
+            End If
+        Next i
+
+        ' Gewinner muss vor Close stehen, sonst bricht der Closing-Handler ab.
+        Gewinner = Best
+        MsgBox("Der Gewinner dieses Spiels ist: " & SpielerName(Gewinner))
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,144 @@
+' Tollpatsch und Xanthippe: Reihum wird mit folgendem Ziel gewürfelt: Wer wirft als Erster einen
+' Tollpatsch (einen Pasch = zwei gleiche Augenwerte) und dann eine Xanthippe (sieben Augen), oder
+' umgekehrt? Ein Wurf kann nie beides sein, da ein Pasch stets eine gerade Summe hat.
+Public Class SpielTollpatsch
+    '****** Festlegen der Initialisierungsdaten:
+    Public Gewinner As Integer
+    Public Spieler As Integer, Gegner As Integer
+    Public SpielerName(15) As String
+    Public SpielZeit As Integer
+    '****** Allgemein benötigte Deklarationen:
+    Dim Reihe As Integer                    'Zeiger für die Spielerreihe
+    Dim xNeigung1, xNeigung2 As Integer     'Neigung der Würfel
+    Dim xSchritt As Integer
+    Dim Wurf1, Wurf2 As Integer             'Augenzahlen
+    '****** Benötigte Deklarationen für dieses Spiel:
+    Dim Tollpatsch(15) As Boolean           'Pasch schon geworfen
+    Dim Xanthippe(15) As Boolean            'Sieben schon geworfen
+    Dim Runde As Integer
+
+    '****** Vorbereiten für Spielstart:
+    Private Sub SpielTollpatsch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Reihe = 0
+        SpielZeit = 0
+        Gewinner = 0
+        Runde = 1
+        For i = 1 To 15
+            Tollpatsch(i) = False
+            Xanthippe(i) = False
+        Next
+        NächsterSpieler()
+    End Sub
+
+    '****** Umschalten auf nächsten Spieler:
+    Sub NächsterSpieler()
+        Reihe = Reihe + 1
+        If Reihe > Spieler + Gegner Then
+            Reihe = 1
+            Runde = Runde + 1
+        End If
+        SpielerdatenAnzeigen()
+        If Reihe <= Spieler Then
+            Button2.Enabled = True
+            Timer2.Enabled = False
+        Else
+            Würfeln()
+        End If
+    End Sub
+
+    '****** Anzeigen der Spielerdaten:
+    Sub SpielerdatenAnzeigen()
+        Label1.Text = SpielerName(Reihe)
+        Label2.Text = "Runde: " & Runde
+        Label3.Text = "Tollpatsch: " & IIf(Tollpatsch(Reihe), "ja", "nein") & vbNewLine & "Xanthippe: " & IIf(Xanthippe(Reihe), "ja", "nein")
+        ' Die Liste aller Spieler steht in zwei Spalten zu höchstens acht Zeilen.
+        Label4.Text = ""
+        Label5.Text = ""
+        For i = 1 To Spieler + Gegner
+            If i <= 8 Then
+                Label4.Text = Label4.Text & SpielerName(i) & ": " & Erreicht(i) & vbNewLine
+            Else
+                Label5.Text = Label5.Text & SpielerName(i) & ": " & Erreicht(i) & vbNewLine
+            End If
+        Next
+    End Sub
+
+    '****** Kurzform für die Liste: T für Tollpatsch, X für Xanthippe:
+    Function Erreicht(i As Integer) As String
+        Erreicht = ""
+        If Tollpatsch(i) Then Erreicht = "T "
+        If Xanthippe(i) Then Erreicht = Erreicht & "X"
+        If Erreicht = "" Then Erreicht = "-"
+    End Function
+
+    '****** Würfel auf die Startposition setzen und die Animation starten:
+    Sub Würfeln()
+        Button2.Enabled = False
+        PictureBox1.Left = 115
+        PictureBox1.Top = 262
+        PictureBox2.Left = 153
+        PictureBox2.Top = 262
+        xNeigung1 = Zufallszahl(-115, 153)
+        xNeigung2 = Zufallszahl(-153, 115)
+        xSchritt = 0
+        Timer1.Enabled = True
+        Timer2.Enabled = True
+    End Sub
+
+    '****** Ablauf der Würfel-Animation:
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        xSchritt = xSchritt + 1
+        Select Case xSchritt
+            Case 1 To 26
+                Wurf1 = Zufallszahl(1, 6)
+                PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                Wurf2 = Zufallszahl(1, 6)
+                PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                PictureBox1.Top = PictureBox1.Top - 10
+                PictureBox1.Left = 115 + xNeigung1 / 26 * xSchritt
+                PictureBox2.Top = PictureBox2.Top - 8
+                PictureBox2.Left = 153 + xNeigung2 / 26 * xSchritt
+            Case 37
+                Timer1.Enabled = False
+                WurfAuswertung()
+        End Select
+    End Sub
+
+    '****** Zählt die Spielzeit hoch:
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+        SpielZeit = SpielZeit + 1
+    End Sub
+    '****** Tollpatsch oder Xanthippe abhaken; wer beides hat, gewinnt:
+    Sub WurfAuswertung()
+        If Wurf1 = Wurf2 Then Tollpatsch(Reihe) = True
+        If Wurf1 + Wurf2 = 7 Then Xanthippe(Reihe) = True
+        If Tollpatsch(Reihe) And Xanthippe(Reihe) Then
+            Auswertung()
+        Else
+            NächsterSpieler()
+        End If
+    End Sub
+
+    '****** Nach Betätigen des "Würfeln"-Buttons:
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Würfeln()
+    End Sub
+
+    '****** Spielende:
+    Sub Auswertung()
+        Timer2.Enabled = False
+        ' Gewinner muss vor Me.Close stehen, sonst bricht der Closing-Handler das Schließen ab.
+        Gewinner = Reihe
+        SpielerdatenAnzeigen()
+        MsgBox("Der Gewinner dieses Spiels ist: " & SpielerName(Gewinner))
+        Me.Close()
+    End Sub
+
+    '****** Während das Spiel noch nicht beendet ist, kann es nicht geschlossen werden:
+    Private Sub SpielTollpatsch_Closing(sender As Object, e As ComponentModel.CancelEventArgs) Handles Me.Closing
+        If Gewinner = 0 Then
+            MsgBox("Das Spiel wird erst beendet, sobald ein Gewinner feststeht.")
+            e.Cancel = True
+        End If
+    End Sub
+End Class

@@ -1,0 +1,134 @@
+' Zeppelin: Acht Runden wird reihum gewürfelt. Die Augen 2 bis 6 lassen den eigenen Zeppelin um so
+' viele Meter steigen, eine 1 lässt ihn abstürzen: Seine Höhe fällt auf 0, und er steigt von dort
+' wieder auf. Nach acht Runden gewinnt, wer am höchsten fliegt; bei gleicher Höhe der frühere
+' Spieler. Nur die besten 7 Spieler spielen mit.
+Public Class SpielZeppelin
+    Public Gewinner As Integer
+    Public Spieler As Integer, Gegner As Integer
+    Public SpielerName(15) As String
+    Public Ausgeschieden(15) As Boolean
+    Public SpielZeit As Integer
+    Dim Reihe As Integer, Runde As Integer
+    Dim xNeigung As Integer, xSchritt As Integer, Wurf As Integer
+    Dim Höhe(15) As Integer
+
+    Private Sub SpielZeppelin_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' Reihe 0, damit der erste Aufruf von NächsterSpieler beim ersten Teilnehmer beginnt.
+        Reihe = 0
+        Runde = 1
+        SpielZeit = 0
+        Gewinner = 0
+        For i = 1 To 15
+            Höhe(i) = 0
+        Next i
+        Call NächsterSpieler()
+    End Sub
+
+    Sub NächsterSpieler()
+        ' Ausgeschiedene Spieler werden übersprungen; nach der achten Runde wird ausgewertet.
+        Do
+            Reihe = Reihe + 1
+            If Reihe > Spieler + Gegner Then
+                Reihe = 0
+                Runde = Runde + 1
+                If Runde > 8 Then
+                    Call Auswertung()
+                    Exit Sub
+                End If
+            End If
+        Loop Until Reihe > 0 AndAlso Ausgeschieden(Reihe) = False
+
+        Call SpielerdatenAnzeigen()
+
+        If Reihe <= Spieler Then
+            Button1.Enabled = True
+            Timer2.Enabled = False
+        Else
+            Call Würfeln()
+        End If
+    End Sub
+
+    Sub SpielerdatenAnzeigen()
+        Label1.Text = SpielerName(Reihe)
+        Label2.Text = "Runde: " & Runde
+        Label3.Text = "Höhe: " & Höhe(Reihe) & " m"
+        ListBox1.Items.Clear()
+        For i = 1 To Spieler + Gegner
+            If Ausgeschieden(i) = False Then ListBox1.Items.Add(SpielerName(i) & ": " & Höhe(i) & " m")
+        Next i
+    End Sub
+
+    Sub Würfeln()
+        Button1.Enabled = False
+        PictureBox1.Left = 134
+        PictureBox1.Top = 262
+        xNeigung = Zufallszahl(-134, 134)
+        xSchritt = 0
+        Timer1.Enabled = True
+        Timer2.Enabled = True
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        xSchritt = xSchritt + 1
+        ' Schritte 1 bis 26 heben den Würfel, 27 bis 36 lassen ihn liegen, Schritt 37 wertet aus.
+        Select Case xSchritt
+            Case 1 To 26
+                Wurf = Zufallszahl(1, 6)
+                PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
+                PictureBox1.Top = PictureBox1.Top - 10
+                PictureBox1.Left = 134 + (xNeigung / 26) * xSchritt
+            Case 37
+                Timer1.Enabled = False
+                Call Wurfauswertung()
+        End Select
+    End Sub
+
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+        SpielZeit = SpielZeit + 1
+    End Sub
+
+    Sub Wurfauswertung()
+        ' Eine 1 lässt den Zeppelin abstürzen, jede andere Zahl lässt ihn steigen.
+        If Wurf = 1 Then
+            Höhe(Reihe) = 0
+        Else
+            Höhe(Reihe) = Höhe(Reihe) + Wurf
+        End If
+        Call SpielerdatenAnzeigen()
+        Call NächsterSpieler()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Call Würfeln()
+    End Sub
+
+    Private Sub SpielZeppelin_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If Gewinner = 0 Then
+            MsgBox("Das Spiel wird erst beendet, sobald ein Gewinner feststeht.")
+            e.Cancel = True
+        End If
+    End Sub
+
+    Sub Auswertung()
+        Dim Best As Integer, BestHöhe As Integer
+        Best = 0
+        BestHöhe = -1
+
+        Timer1.Enabled = False
+        Timer2.Enabled = False
+
+        ' Nur eine echt größere Höhe übernimmt die Führung, so gewinnt bei Gleichstand der frühere
+        ' Spieler, auch wenn alle bei 0 stehen.
+        For i = 1 To Spieler + Gegner
+            If Ausgeschieden(i) = False And Höhe(i) > BestHöhe Then
+                BestHöhe = Höhe(i)
+                Best = i
+            End If
+        Next i
+
+        ' Gewinner muss vor Close stehen, sonst bricht der Closing-Handler ab.
+        Gewinner = Best
+        MsgBox("Der Gewinner dieses Spiels ist: " & SpielerName(Gewinner))
+        Me.Close()
+    End Sub
+End Class

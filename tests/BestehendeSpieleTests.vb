@@ -1,0 +1,202 @@
+''' <summary>
+''' Jedes Spiel des ersten Stands einmal, wie Hauptfenster es spielt, mit Computerspielern bis
+''' zu einem Gewinner aus 1 bis Spieler + Gegner.
+''' </summary>
+Public Class BestehendeSpieleTests
+    <Fact> Sub SpielSpatz()
+        Dim Spiel As New SpielSpatz()
+        Spielen(Spiel, 1, 2, Sub() Klicken(Spiel, "Würfeln"))
+    End Sub
+
+    <Fact> Sub Spiel1000()
+        Spielen(New Spiel1000())
+    End Sub
+
+    <Fact> Sub Spiel10000()
+        Spielen(New Spiel10000())
+    End Sub
+
+    <Fact> Sub Spiel1Bis16()
+        Spielen(New Spiel1Bis16())
+    End Sub
+
+    <Fact> Sub Spiel2Lottchen()
+        Spielen(New Spiel2Lottchen())
+    End Sub
+
+    <Fact> Sub Spiel5Finger()
+        Spielen(New Spiel5Finger())
+    End Sub
+
+    <Fact> Sub Spiel6()
+        Spielen(New Spiel6())
+    End Sub
+
+    <Fact> Sub Spiel66_2()
+        Spielen(New Spiel66_2())
+    End Sub
+
+    <Fact> Sub Spiel9_1()
+        Spielen(New Spiel9_1())
+    End Sub
+
+    <Fact> Sub Spiel9_2()
+        Spielen(New Spiel9_2())
+    End Sub
+
+    <Fact> Sub SpielAmerika()
+        Spielen(New SpielAmerika())
+    End Sub
+
+    <Fact> Sub SpielChicago()
+        Spielen(New SpielChicago())
+    End Sub
+
+    <Fact> Sub SpielChicago2()
+        Spielen(New SpielChicago2())
+    End Sub
+
+    <Fact> Sub SpielChicagoHT()
+        Spielen(New SpielChicagoHT())
+    End Sub
+
+    <Fact> Sub SpielFaule6()
+        Spielen(New SpielFaule6())
+    End Sub
+
+    <Fact> Sub SpielFenster()
+        Spielen(New SpielFenster())
+    End Sub
+
+    <Fact> Sub SpielFilzlaus1()
+        Spielen(New SpielFilzlaus1())
+    End Sub
+
+    <Fact> Sub SpielFilzlaus2()
+        Spielen(New SpielFilzlaus2())
+    End Sub
+
+    <Fact> Sub SpielFilzlaus3()
+        Spielen(New SpielFilzlaus3())
+    End Sub
+
+    <Fact> Sub SpielGeradeAbwärts()
+        Spielen(New SpielGeradeAbwärts())
+    End Sub
+
+    <Fact> Sub SpielGeradeAufwärts()
+        Spielen(New SpielGeradeAufwärts())
+    End Sub
+
+    <Fact> Sub SpielHansel()
+        Spielen(New SpielHansel())
+    End Sub
+
+    <Fact> Sub SpielHausnummern2()
+        Spielen(New SpielHausnummern2())
+    End Sub
+
+    <Fact> Sub SpielHerz()
+        Spielen(New SpielHerz())
+    End Sub
+
+    <Fact> Sub SpielHoch()
+        Spielen(New SpielHoch())
+    End Sub
+
+    <Fact> Sub SpielKillroy()
+        Spielen(New SpielKillroy())
+    End Sub
+
+    <Fact> Sub SpielKleeblatt()
+        Spielen(New SpielKleeblatt())
+    End Sub
+
+    <Fact> Sub SpielKniffel()
+        Spielen(New SpielKniffel())
+    End Sub
+
+    <Fact> Sub SpielLasVegas()
+        Spielen(New SpielLasVegas())
+    End Sub
+
+    <Fact> Sub SpielMäxchen()
+        Spielen(New SpielMäxchen())
+    End Sub
+
+    <Fact> Sub SpielMarathon()
+        Spielen(New SpielMarathon())
+    End Sub
+
+    <Fact> Sub SpielMax()
+        Spielen(New SpielMax())
+    End Sub
+
+    <Fact> Sub SpielMaxMoritz()
+        Spielen(New SpielMaxMoritz())
+    End Sub
+
+    <Fact> Sub SpielMeier()
+        Spielen(New SpielMeier())
+    End Sub
+
+    <Fact> Sub SpielPasch1()
+        Spielen(New SpielPasch1())
+    End Sub
+
+    <Fact> Sub SpielPasch2()
+        Spielen(New SpielPasch2())
+    End Sub
+
+    <Fact> Sub SpielPeter()
+        Spielen(New SpielPeter())
+    End Sub
+
+    <Fact> Sub SpielPlusMinus2()
+        Spielen(New SpielPlusMinus2())
+    End Sub
+
+    <Fact> Sub SpielPunkteLöschen()
+        Spielen(New SpielPunkteLöschen())
+    End Sub
+
+    <Fact> Sub SpielRambaZamba()
+        Spielen(New SpielRambaZamba())
+    End Sub
+
+    <Fact> Sub SpielSequenzen()
+        Spielen(New SpielSequenzen())
+    End Sub
+
+    <Fact> Sub SpielSiamZwillinge()
+        Spielen(New SpielSiamZwillinge())
+    End Sub
+
+    <Fact> Sub SpielStreichhölzer()
+        Spielen(New SpielStreichhölzer())
+    End Sub
+
+    <Fact> Sub SpielSultan()
+        Spielen(New SpielSultan())
+    End Sub
+
+    <Fact> Sub SpielTeilen()
+        Spielen(New SpielTeilen())
+    End Sub
+
+    <Fact> Sub SpielVaBanque()
+        Spielen(New SpielVaBanque())
+    End Sub
+
+    <Fact> Sub SpielWürfelpoker()
+        Spielen(New SpielWürfelpoker())
+    End Sub
+
+    <Fact> Sub SpielZentavesta()
+        Spielen(New SpielZentavesta())
+    End Sub
+
+    <Fact> Sub SpielZwillinge()
+        Spielen(New SpielZwillinge())
+    End Sub
+End Class
