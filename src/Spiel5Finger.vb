@@ -108,19 +108,19 @@ Public Class Spiel5Finger
             Case 1 To 26
                 Wurf1 = Zufallszahl(1, 6)
 
-                PictureBox1.Image = System.Drawing.Bitmap.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                PictureBox1.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' After 26 steps the die has moved exactly xNeigung1 sideways. For example, with
                 ' xNeigung1 = 52 at step 13, Left = 96 + 2 * 13 = 122.
                 PictureBox1.Left = 96 + (xNeigung1 / 26) * xSchritt
 
                 Wurf2 = Zufallszahl(1, 6)
-                PictureBox2.Image = System.Drawing.Bitmap.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                PictureBox2.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = 134 + (xNeigung2 / 26) * xSchritt
 
                 Wurf3 = Zufallszahl(1, 6)
-                PictureBox3.Image = System.Drawing.Bitmap.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                PictureBox3.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                 PictureBox3.Top = PictureBox3.Top - 6
                 PictureBox3.Left = 172 + (xNeigung3 / 26) * xSchritt
             Case 37

@@ -146,12 +146,12 @@ Public Class Spiel9_2
                 End If
 
             Case 2 'Wegnahmephase
-                ' A sum of 9 changes nothing; below 9 the player takes chips back, e.g. a 4 adds
-                ' 5.
-                Pott = Pott + (Wurf1 + Wurf2 - 9)
-                Punkte(Reihe) = Punkte(Reihe) - (Wurf1 + Wurf2 - 9)
+                ' A sum of 9 changes nothing; below 9 the player gives chips back to the pot,
+                ' e.g. a 4 returns 5, and above 9 he takes more from it.
+                Pott = Pott - (Wurf1 + Wurf2 - 9)
+                Punkte(Reihe) = Punkte(Reihe) + (Wurf1 + Wurf2 - 9)
 
-                ' A high roll can take more than remain, so below zero also wins.
+                ' A low roll can return more than remain, so below zero also wins.
                 If Punkte(Reihe) <= 0 Then
                     Timer2.Enabled = False
                     'Gewinner melden

@@ -64,7 +64,7 @@ Public Class SpielRambaZamba
         Select Case xSchritt
             Case 1 To 26
                 Wurf = Allgemein.Zufallszahl(1, 6)
-                PictureBox1.Image = System.Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
+                PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
                 ' Rises 10 per tick: 26 ticks lift it from 262 to 2.
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' Moves the die sideways in 26 equal steps, ending at 134 + xNeigung, so 0 to 268

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Das Hauptformular: nimmt die Namen der menschlichen Spieler auf (ListBox2, höchstens 15) und
-''' listet die gespeicherten Marathons aus data\SaveGame.ini.
+''' listet die gespeicherten Marathons aus data\SaveGame.ini. Button2 startet einen neuen Marathon,
+''' Button3 lädt den gewählten; solange Hauptfenster offen ist, bleibt dieses Fenster verborgen.
 ''' </summary>
 Public Class Startfenster
     ''' <summary>
@@ -8,8 +9,12 @@ Public Class Startfenster
     ''' </summary>
     Dim Spielstände As New List(Of Integer)
 
-    Private Sub Startfenster_Load(sender As Object, e As EventArgs) Handles Me.Load
-        SpielständeLesen()
+    ''' <summary>
+    ''' Liest die Spielstände beim Start und jedes Mal, wenn Hauptfenster dieses Fenster wieder
+    ''' zeigt, damit ein eben gespeicherter Marathon in der Liste steht.
+    ''' </summary>
+    Private Sub Startfenster_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then SpielständeLesen()
     End Sub
 
     ''' <summary>
@@ -40,5 +45,31 @@ Public Class Startfenster
             TextBox1.Text = ""
         End If
         TextBox1.Focus()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If ListBox2.Items.Count = 0 Then
+            MsgBox("Bitte zuerst mindestens einen Spieler eintragen.")
+            Exit Sub
+        End If
+        MarathonÖffnen(0)
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If ListBox1.SelectedIndex < 0 Then
+            MsgBox("Bitte zuerst einen gespeicherten Marathon wählen.")
+            Exit Sub
+        End If
+        MarathonÖffnen(Spielstände(ListBox1.SelectedIndex))
+    End Sub
+
+    ''' <summary>
+    ''' Öffnet Hauptfenster mit Spielstand Nummer (0 = neuer Marathon). Hauptfenster zeigt dieses
+    ''' Fenster wieder, wenn es schließt.
+    ''' </summary>
+    Sub MarathonÖffnen(Nummer As Integer)
+        Hauptfenster.SpielstandNummer = Nummer
+        Me.Hide()
+        Hauptfenster.Show()
     End Sub
 End Class

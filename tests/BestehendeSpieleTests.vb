@@ -105,7 +105,15 @@ Public Class BestehendeSpieleTests
     End Sub
 
     <Fact> Sub SpielKillroy()
-        Spielen(New SpielKillroy())
+        ' Die Gegner rechnen nur, solange ein Mensch rechnet: der Mensch legt Würfel + Würfel +
+        ' Würfel, durch Klicks auf die Würfel und das Pluszeichen.
+        Dim Spiel As New SpielKillroy()
+        Dim OnClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Spielen(Spiel, 1, 2, Sub()
+                                 For Each Feld In {Spiel.PictureBox10, Spiel.PictureBox4, Spiel.PictureBox11, Spiel.PictureBox4, Spiel.PictureBox9}
+                                     If Feld.Enabled Then OnClick.Invoke(Feld, New Object() {EventArgs.Empty})
+                                 Next
+                             End Sub)
     End Sub
 
     <Fact> Sub SpielKleeblatt()

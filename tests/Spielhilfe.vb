@@ -1,21 +1,33 @@
 ''' <summary>
 ''' Spielt ein Spielfenster so, wie Hauptfenster es spielt: Spieler, Gegner und Namen setzen,
-''' ShowDialog, dann SpielZeit und Gewinner lesen. Ein Timer dieses Threads beantwortet die
-''' Meldungen (MsgBox), kürzt die Timer des Fensters und bricht nach Frist ab.
+''' ShowDialog, dann SpielZeit und Gewinner lesen. Timer dieses Threads beantworten die
+''' Meldungen (MsgBox), beschleunigen die Timer des Fensters und brechen nach Frist ab.
 ''' </summary>
 Module Spielhilfe
     Public Const Frist As Integer = 240
 
     ''' <summary>
-    ''' Kürzt jeden Timer des Fensters auf 1 ms und schließt offene Meldungsfenster.
+    ''' Kürzt jeden Timer des Fensters auf 1 ms und lässt jeden laufenden zusätzlich bis zu
+    ''' zehnmal ticken.
     ''' </summary>
     Sub Beschleunigen(Fenster As Form)
+        Dim OnTick = GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         For Each Feld In Fenster.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
             If Feld.FieldType Is GetType(Timer) Then
                 Dim t As Timer = Feld.GetValue(Fenster)
                 If t IsNot Nothing AndAlso t.Interval > 1 Then t.Interval = 1
+                For i = 1 To 10
+                    If t Is Nothing OrElse Not t.Enabled OrElse Not Fenster.Visible Then Exit For
+                    OnTick.Invoke(t, New Object() {EventArgs.Empty})
+                Next
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Schließt offene Meldungsfenster (MsgBox).
+    ''' </summary>
+    Sub MeldungenSchließen()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" Then f.Close()
         Next
@@ -24,24 +36,33 @@ Module Spielhilfe
     ''' <summary>
     ''' Zeigt Fenster modal, bis es schließt, während Helfer alle 10 ms läuft. Nach Frist Sekunden
     ''' wird Gewinner auf −1 gesetzt und das Fenster geschlossen, so dass der Test scheitert.
+    ''' Mono lässt einen Timer nicht erneut ticken, solange sein Tick läuft: zeigt ein Tick von
+    ''' Spielzug eine Meldung, schließt Wächter sie.
     ''' </summary>
     Sub Zeigen(Fenster As Object, Optional Helfer As Action = Nothing)
         Dim Start As Date = Now
-        Dim Uhr As New Timer With {.Interval = 10}
-        AddHandler Uhr.Tick, Sub()
-                                 Beschleunigen(Fenster)
-                                 If Helfer IsNot Nothing Then Helfer()
-                                 If (Now - Start).TotalSeconds > Frist And Fenster.Visible Then
-                                     Fenster.Gewinner = -1
-                                     Fenster.Close()
-                                 End If
-                             End Sub
-        Uhr.Start()
+        Dim Wächter As New Timer With {.Interval = 10}
+        Dim Spielzug As New Timer With {.Interval = 10}
+        AddHandler Wächter.Tick, Sub()
+                                     MeldungenSchließen()
+                                     If (Now - Start).TotalSeconds > Frist And Fenster.Visible Then
+                                         Fenster.Gewinner = -1
+                                         Fenster.Close()
+                                     End If
+                                 End Sub
+        AddHandler Spielzug.Tick, Sub()
+                                      Beschleunigen(Fenster)
+                                      If Helfer IsNot Nothing And Fenster.Visible Then Helfer()
+                                  End Sub
+        Wächter.Start()
+        Spielzug.Start()
         Try
             Fenster.ShowDialog()
         Finally
-            Uhr.Stop()
-            Uhr.Dispose()
+            Wächter.Dispose()
+            Spielzug.Dispose()
+            ' Ein gescheitertes Spiel soll nicht in den nächsten Test weiterticken.
+            Fenster.Dispose()
         End Try
     End Sub
 
@@ -60,8 +81,8 @@ Module Spielhilfe
     End Function
 
     ''' <summary>
-    ''' Spielt das Spiel mit Spieler Menschen und Gegner Computerspielern (Helfer spielt für die Menschen) und prüft, dass ein
-    ''' Gewinner aus 1 bis Spieler + Gegner feststeht und SpielZeit gezählt wurde.
+    ''' Spielt das Spiel mit Spieler Menschen und Gegner Computerspielern (Helfer spielt für die
+    ''' Menschen) und prüft, dass ein Gewinner aus 1 bis Spieler + Gegner feststeht.
     ''' </summary>
     Function Spielen(Spiel As Object, Optional Spieler As Integer = 0, Optional Gegner As Integer = 3, Optional Helfer As Action = Nothing) As Object
         Spiel.Spieler = Spieler
@@ -69,10 +90,15 @@ Module Spielhilfe
         For i = 1 To 15
             If i <= Spieler Then Spiel.SpielerName(i) = "Mensch " & i Else Spiel.SpielerName(i) = "Gegner " & (i - Spieler)
         Next
+        ' Wo Hauptfenster die Rangliste kürzt, sind die leeren Plätze immer ausgeschieden.
+        If Spiel.GetType().GetField("Ausgeschieden") IsNot Nothing Then
+            For i = Spieler + Gegner + 1 To 15
+                Spiel.Ausgeschieden(i) = True
+            Next
+        End If
         Zeigen(Spiel, Helfer)
         Assert.InRange(CInt(Spiel.Gewinner), 1, Spieler + Gegner)
         Assert.True(Spiel.SpielZeit >= 0)
-        Spiel.Dispose()
         Return Spiel
     End Function
 End Module
