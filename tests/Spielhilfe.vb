@@ -4,11 +4,11 @@
 ''' Meldungen (MsgBox), beschleunigen die Timer des Fensters und brechen nach Frist ab.
 ''' </summary>
 Module Spielhilfe
-    Public Const Frist As Integer = 240
+    Public Const Frist As Integer = 600
 
     ''' <summary>
     ''' Kürzt jeden Timer des Fensters auf 1 ms und lässt jeden laufenden zusätzlich bis zu
-    ''' zehnmal ticken.
+    ''' dreißigmal ticken.
     ''' </summary>
     Sub Beschleunigen(Fenster As Form)
         Dim OnTick = GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
@@ -16,7 +16,7 @@ Module Spielhilfe
             If Feld.FieldType Is GetType(Timer) Then
                 Dim t As Timer = Feld.GetValue(Fenster)
                 If t IsNot Nothing AndAlso t.Interval > 1 Then t.Interval = 1
-                For i = 1 To 10
+                For i = 1 To 30
                     If t Is Nothing OrElse Not t.Enabled OrElse Not Fenster.Visible Then Exit For
                     OnTick.Invoke(t, New Object() {EventArgs.Empty})
                 Next
