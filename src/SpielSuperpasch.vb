@@ -2,14 +2,16 @@
 ''' Superpasch mit sechs Würfeln, das letzte Spiel des Marathons (die Regelseite ist nur als
 ''' Ressource da): Jeder wirft reihum alle sechs Würfel; der größte Pasch des Wurfs (die meisten
 ''' gleichen Würfel, bei gleich vielen die höheren) zählt seine Augen. Wer einen Superpasch wirft,
-''' sechs gleiche, gewinnt sofort. Sonst wird Runde um Runde gespielt, bis die Restzeit der
-''' Marathon-Distanz gelaufen ist; dann gewinnt die höchste Punktzahl, bei Gleichstand der vordere Platz.
+''' sechs gleiche, gewinnt sofort. Sonst werden 5 Runden gespielt; dann gewinnt die höchste Punktzahl,
+''' bei Gleichstand der vordere Platz. Die zurückgegebene Spielzeit deckt die Restzeit, damit der
+''' Marathon mit diesem Spiel seine Distanz erreicht.
 ''' </summary>
 Public Class SpielSuperpasch
     Public Gewinner As Integer                                                          'Die Positionsnummer des Spielgewinners
     Public Spieler As Integer, Gegner As Integer
     Public SpielerName(15) As String
     Public SpielZeit As Integer                                                         'Sekunden, die Timer2 während des Spiels zählt
+    Const MaxRunden As Integer = 5
     Public Restzeit As Integer                                                          'Sekunden bis zum Ende der Marathon-Distanz, von Hauptfenster gesetzt (negativ, wenn schon erreicht)
 
     Dim Reihe As Integer                                                                'Der Spieler, der gerade an der Reihe ist
@@ -36,13 +38,11 @@ Public Class SpielSuperpasch
         NächsterSpieler()
     End Sub
 
-    'Geht auf den nächsten Spieler weiter; ist am Rundenende die Restzeit gelaufen, kommt die Auswertung
+    'Geht auf den nächsten Spieler weiter; nach der letzten Runde kommt die Auswertung
     Sub NächsterSpieler()
         Reihe += 1
         If Reihe > Spieler + Gegner Then
-            ' Die Spielzeit wächst mit jedem Wurf, so endet das Spiel sicher; bei Restzeit 0 oder
-            ' weniger nach der ersten Runde.
-            If SpielZeit >= Restzeit Then
+            If Runde = MaxRunden Then
                 Auswertung()
                 Exit Sub
             End If
@@ -61,7 +61,7 @@ Public Class SpielSuperpasch
 
     Sub SpielerdatenAnzeigen()
         Label1.Text = SpielerName(Reihe)
-        Label2.Text = "Runde: " & Runde & ", noch " & Math.Max(0, Restzeit - SpielZeit) & " s"
+        Label2.Text = "Runde: " & Runde & " von " & MaxRunden
         Label3.Text = "Punkte: " & Punkte(Reihe)
         ' Der Punktestand aller Spieler, Plätze 1 bis 8 links und 9 bis 15 rechts.
         Label5.Text = ""
@@ -142,6 +142,8 @@ Public Class SpielSuperpasch
     Sub Beenden(Sieger As Integer)
         Timer1.Enabled = False
         Timer2.Enabled = False
+        ' Das letzte Spiel läuft die restliche Distanz des Marathons zu Ende.
+        If SpielZeit < Restzeit Then SpielZeit = Restzeit
         ' Gewinner vor Close setzen, sonst bricht der Closing-Handler ab.
         Gewinner = Sieger
         Reihe = Sieger

@@ -23,6 +23,7 @@ Public Class SpielWürfelpoker
     ''' </summary>
     Sub NächsterSpieler()    ' bestimmt den neuen aktiven Spieler
 
+        Dim Rundenbeginn As Boolean = (Reihe = 0)
         Do
             Reihe = Reihe + 1               ' ermittelt den nächsten Spieler
             ' Passing the last index ends the round. Auswertung has already started the next turn,
@@ -39,9 +40,9 @@ Public Class SpielWürfelpoker
         WürfelAktiv1 = True : WürfelAktiv2 = True : WürfelAktiv3 = True : WürfelAktiv4 = True : WürfelAktiv5 = True
 
 
-        ' The ante is only taken when the turn lands on index 1: each active player pays one chip
-        ' into a pot that starts from 0.
-        If Reihe = 1 Then          ' stellt die Würfel fürs neue Spiel zur Verfügung
+        ' The ante is taken when a round begins (Reihe 0), even if player 1 is out: each active
+        ' player pays one chip into a pot that starts from 0.
+        If Rundenbeginn Then          ' stellt die Würfel fürs neue Spiel zur Verfügung
             Pott = 0
             For i = 1 To Spieler + Gegner
                 If Ausgeschieden(i) = False Then
@@ -162,7 +163,7 @@ Public Class SpielWürfelpoker
             For i = 1 To 15
                 Punkte(i) = 0
             Next i
-            ' Reihe 0 makes NächsterSpieler advance to player 1, which collects the new ante.
+            ' Reihe 0 makes NächsterSpieler advance to the first active player and collect the new ante.
             Reihe = 0
             Wurf = 1
             BestWurf = 0

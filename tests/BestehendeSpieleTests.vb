@@ -197,7 +197,10 @@ Public Class BestehendeSpieleTests
     End Sub
 
     <Fact> Sub SpielWürfelpoker()
-        Spielen(New SpielWürfelpoker())
+        ' Wie aus Hauptfenster, wenn Platz 1 nicht unter den besten fünf ist: der Einsatz muss trotzdem kommen.
+        Dim Spiel As New SpielWürfelpoker()
+        Spiel.Ausgeschieden(1) = True
+        Spielen(Spiel, 0, 4)
     End Sub
 
     <Fact> Sub SpielZentavesta()

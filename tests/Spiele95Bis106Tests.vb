@@ -35,8 +35,9 @@ Public Class Spiele95Bis106Tests
 
     <Fact> Sub SpielSuperpasch()
         Dim Spiel As New SpielSuperpasch()
-        ' Ein paar Sekunden Restzeit, damit mehr als eine Runde gespielt wird.
-        Spiel.Restzeit = 150
+        ' Wie aus Hauptfenster: viel Restzeit, das Spiel endet trotzdem und läuft die Distanz zu Ende.
+        Spiel.Restzeit = 120000
         Spielen(Spiel, 1, 2, Sub() Klicken(Spiel, "Würfeln"))
+        Assert.True(Spiel.SpielZeit >= Spiel.Restzeit)
     End Sub
 End Class
