@@ -57,11 +57,17 @@ Public Class Spiel10000
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Würfeln()
     End Sub
+    Private Sub BildLaden(Bild As PictureBox, Pfad As String)
+        Dim Alt As Drawing.Image = Bild.Image
+        Bild.Image = Image.FromFile(Pfad)
+        If Alt IsNot Nothing Then Alt.Dispose()
+    End Sub
     ''' <summary>
     ''' Held dice keep their position and face. Only active dice go back to the start row.
     ''' </summary>
     Sub Würfeln()
         Button2.Enabled = False
+        Button1.Enabled = False
         Timer2.Enabled = True
         PictureBox1.Visible = True
         PictureBox2.Visible = True
@@ -114,7 +120,7 @@ Public Class Spiel10000
                     ' The face is redrawn on every tick, so the value drawn on tick 26 is the
                     ' result of the roll.
                     Wurf1 = Zufallszahl(1, 6)
-                    PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                    BildLaden(PictureBox1, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                     PictureBox1.Top -= 10
                     ' On tick 26 the factor xSchritt / 26 is 1, so the die ends exactly at start +
                     ' xNeigung1.
@@ -122,25 +128,25 @@ Public Class Spiel10000
                 End If
                 If WürfelAktiv2 Then
                     Wurf2 = Zufallszahl(1, 6)
-                    PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                    BildLaden(PictureBox2, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                     PictureBox2.Top -= 8
                     PictureBox2.Left = 96 + (xNeigung2 / 26) * xSchritt
                 End If
                 If WürfelAktiv3 Then
                     Wurf3 = Zufallszahl(1, 6)
-                    PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                    BildLaden(PictureBox3, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                     PictureBox3.Top -= 6
                     PictureBox3.Left = 134 + (xNeigung3 / 26) * xSchritt
                 End If
                 If WürfelAktiv4 Then
                     Wurf4 = Zufallszahl(1, 6)
-                    PictureBox4.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf4 & ".jpg")
+                    BildLaden(PictureBox4, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf4 & ".jpg")
                     PictureBox4.Top -= 4
                     PictureBox4.Left = 172 + (xNeigung4 / 26) * xSchritt
                 End If
                 If WürfelAktiv5 Then
                     Wurf5 = Zufallszahl(1, 6)
-                    PictureBox5.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf5 & ".jpg")
+                    BildLaden(PictureBox5, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf5 & ".jpg")
                     PictureBox5.Top -= 2
                     PictureBox5.Left = 210 + (xNeigung5 / 26) * xSchritt
                 End If
@@ -234,22 +240,27 @@ Public Class Spiel10000
     ''' Holding a die cannot be undone. Only NächsterSpieler reactivates dice.
     ''' </summary>
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv4 = False
         PictureBox4.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf4 & ".jpg")
     End Sub
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv1 = False
         PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf1 & ".jpg")
     End Sub
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv2 = False
         PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf2 & ".jpg")
     End Sub
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv3 = False
         PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf3 & ".jpg")
     End Sub
     Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv5 = False
         PictureBox5.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf5 & ".jpg")
     End Sub
