@@ -120,7 +120,9 @@ Public Class Spiel6
             ' reaches 134 + xNeigung. Ticks 27 to 36 are a pause before the roll is scored.
             Case 1 To 26
                 Wurf = Allgemein.Zufallszahl(1, 6)
+                Dim AltesBild As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
+                If AltesBild IsNot Nothing Then AltesBild.Dispose()
                 PictureBox1.Top -= 10
                 PictureBox1.Left = 134 + xNeigung / 26 * xSchritt
 
