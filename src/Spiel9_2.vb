@@ -75,11 +75,13 @@ Public Class Spiel9_2
                 'Augenzahl auswürfeln
                 Wurf1 = Zufallszahl(1, 6)
                 'Bild zuweisen
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
 
                 ' Both faces re-roll every step; only the values from step 26 are scored.
                 Wurf2 = Zufallszahl(1, 6)
                 'Bild zuweisen
+                If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
 
                 'Picturbox Würfel bewegen
@@ -139,8 +141,10 @@ Public Class Spiel9_2
                             Ausgeschieden(y) = True
                         End If
                     Next
-                    Meldung = ZeichenLöschen(Meldung, Len(Meldung) - 1, 2)
-                    MsgBox("Folgende Spieler haben keine Chips bekommen und müssen ausscheiden:" & vbNewLine & Meldung)
+                    If Meldung <> "" Then
+                        Meldung = ZeichenLöschen(Meldung, Len(Meldung) - 1, 2)
+                        MsgBox("Folgende Spieler haben keine Chips bekommen und müssen ausscheiden:" & vbNewLine & Meldung)
+                    End If
                     ' Phase 2 starts with the next player.
                     Phase = 2
                 End If
