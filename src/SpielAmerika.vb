@@ -128,6 +128,7 @@ Public Class SpielAmerika
         ' stays visible. Tick 37 stops the timer and evaluates.
         Select Case xSchritt
             Case 1 To 26
+                Dim AlteBilder() As Drawing.Image = {PictureBox1.Image, PictureBox2.Image, PictureBox3.Image, PictureBox4.Image, PictureBox5.Image, PictureBox6.Image}
                 ' Die k is thrown only while Punkte is below k. Collected dice keep the value k
                 ' and a grey image, and they do not move.
                 If Runde(Reihe) = 1 Then
@@ -249,6 +250,9 @@ Public Class SpielAmerika
                         PictureBox6.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel6.jpg")
                     End If
                 End If
+                For Each AltesBild As Drawing.Image In AlteBilder
+                    If AltesBild IsNot Nothing Then AltesBild.Dispose()
+                Next
             Case 37
                 Timer1.Enabled = False
                 WurfAuswertung()
