@@ -64,7 +64,7 @@ Public Class SpielChicago
         SpielerdatenAnzeigen()
 
         If Reihe <= Spieler Then 'Also ist nun ein Mensch dran
-            If Versuch = 1 Then
+            If Versuch = 0 Then
                 Button1.Enabled = False
             Else
                 Button1.Enabled = True
@@ -118,6 +118,12 @@ Public Class SpielChicago
         Würfeln()
     End Sub
 
+    Private Sub WürfelbildSetzen(Box As PictureBox, Pfad As String)
+        Dim Alt As Drawing.Image = Box.Image
+        Box.Image = Image.FromFile(Pfad)
+        If Alt IsNot Nothing Then Alt.Dispose()
+    End Sub
+
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         'Hier wird die eigentliche Würfelanimation ausgewertet.
         xSchritt = xSchritt + 1
@@ -128,7 +134,7 @@ Public Class SpielChicago
             Case 1 To 26
                 If AktivWürfel(1) = True Then
                     Wurf1 = Zufallszahl(1, 6)
-                    PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                    WürfelbildSetzen(PictureBox1, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                     PictureBox1.Top = PictureBox1.Top - 10
                     ' This interpolates toward the start plus xNeigung1. For example, with
                     ' xNeigung1 = 52 the die moves 2 px per tick and ends at Left 148.
@@ -136,13 +142,13 @@ Public Class SpielChicago
                 End If
                 If AktivWürfel(2) = True Then
                     Wurf2 = Zufallszahl(1, 6)
-                    PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                    WürfelbildSetzen(PictureBox2, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                     PictureBox2.Top = PictureBox2.Top - 8
                     PictureBox2.Left = 134 + (xNeigung2 / 26) * xSchritt
                 End If
                 If AktivWürfel(3) = True Then
                     Wurf3 = Zufallszahl(1, 6)
-                    PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                    WürfelbildSetzen(PictureBox3, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                     PictureBox3.Top = PictureBox3.Top - 6
                     PictureBox3.Left = 172 + (xNeigung3 / 26) * xSchritt
                 End If
@@ -218,9 +224,8 @@ Public Class SpielChicago
                 End If
             Next i
 
-            ' Aktiv = 3 means no die has been kept in this turn at all, so the turn ends with a
-            ' score of 0.
-            If Versuch = BestVersuche Or Aktiv = 3 Then
+            ' The turn ends on the last allowed throw, or when no die is still active.
+            If Versuch = BestVersuche Or Aktiv = 0 Then
                 If Punkte(Reihe) > BestPunkte Then
                     BestSpieler = Reihe
                     BestPunkte = Punkte(Reihe)
@@ -287,7 +292,7 @@ Public Class SpielChicago
     Public Sub Rundenwertung()
         'Zunächst werden die letzten Änderungen eingetragen.
         Dim MaxWert As Integer = Integer.MaxValue
-        SpielerdatenAnzeigen()
+        Reihe = Spieler + Gegner : SpielerdatenAnzeigen()
         Button1.Enabled = False : Button2.Enabled = False
         Timer2.Enabled = False
 
