@@ -51,7 +51,7 @@ Public Class SpielChicago2
         SpielerdatenAnzeigen()
         ' Würfeln
         If Reihe <= Spieler Then
-            If Versuch <> 1 Then
+            If Versuch > 0 Then
                 Button1.Enabled = True
             Else
                 Button1.Enabled = False
@@ -104,6 +104,7 @@ Public Class SpielChicago2
             Case 1 To 26
                 If AktivWürfel(1) Then
                     Wurf1 = CInt(Zufallszahl(1, 6))
+                    If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                     PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                     ' Die 1 rises 10 pixels per step, 260 in all, from Top 262 to 2. Dice 2 and 3
                     ' rise 8 and 6 pixels and end at 54 and 106.
@@ -115,12 +116,14 @@ Public Class SpielChicago2
                 End If
                 If AktivWürfel(2) Then
                     Wurf2 = CInt(Zufallszahl(1, 6))
+                    If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                     PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                     PictureBox2.Top = PictureBox2.Top - 8
                     PictureBox2.Left = CInt(134 + xNeigung2 / 26 * xSchritt)
                 End If
                 If AktivWürfel(3) Then
                     Wurf3 = CInt(Zufallszahl(1, 6))
+                    If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
                     PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                     PictureBox3.Top = PictureBox3.Top - 6
                     PictureBox3.Left = CInt(172 + xNeigung3 / 26 * xSchritt)
@@ -184,9 +187,9 @@ Public Class SpielChicago2
             For Würfelnummer As Integer = 1 To 3
                 If AktivWürfel(Würfelnummer) Then Summe += 1
             Next Würfelnummer
-            ' The turn ends on the last allowed throw, or when all three dice are still active
+            ' The turn ends on the last allowed throw, or when no die is still active
             ' after this throw. Otherwise the remaining dice are thrown again.
-            If Versuch = BestVersuche Or Summe = 3 Then
+            If Versuch = BestVersuche Or Summe = 0 Then
                 ' Kept dice are not thrown again and keep their last value, so 4, 5 and 6 count in
                 ' any order, even across throws. The 301 then replaces the summed points.
                 If Wurf1 = 4 And Wurf2 = 5 And Wurf3 = 6 Then Punkte(Reihe) = 301
@@ -264,7 +267,7 @@ Public Class SpielChicago2
         Dim BestWert As Integer = Int32.MaxValue
         Dim Verlierer, SpielerNr, Gewinnerwert, Wert, Letzter As Integer
         Wert = 0
-        SpielerdatenAnzeigen()
+        If Reihe <= UBound(SpielerName) Then SpielerdatenAnzeigen()
         Button1.Enabled = False
         Button2.Enabled = False
         Timer2.Enabled = False
