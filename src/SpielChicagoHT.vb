@@ -31,7 +31,7 @@ Public Class SpielChicagoHT
         SpielerdatenAnzeigen()
 
         If Reihe <= Spieler Then                                                                                                            'Aktionsblöcke
-            If Versuch <> 1 Then Button1.Enabled = True Else Button1.Enabled = False
+            If Versuch <> 0 Then Button1.Enabled = True Else Button1.Enabled = False
             Button2.Enabled = True
             Timer2.Enabled = False
         Else
@@ -57,9 +57,14 @@ Public Class SpielChicagoHT
         For i = 1 To SpielerChips(Reihe) : Chips(i).Visible = True : Next
         For i = SpielerChips(Reihe) + 1 To 40 : Chips(i).Visible = False : Next
         ' Set-aside dice are shown with the dark grey image of their face, 1 to 6.
-        If AktivWürfel(1) = False Then PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf1 & ".jpg")
-        If AktivWürfel(2) = False Then PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf2 & ".jpg")
-        If AktivWürfel(3) = False Then PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf3 & ".jpg")
+        If AktivWürfel(1) = False Then BildSetzen(PictureBox1, My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf1 & ".jpg")
+        If AktivWürfel(2) = False Then BildSetzen(PictureBox2, My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf2 & ".jpg")
+        If AktivWürfel(3) = False Then BildSetzen(PictureBox3, My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf3 & ".jpg")
+    End Sub
+    Private Sub BildSetzen(Box As PictureBox, Pfad As String)
+        Dim Alt As Drawing.Image = Box.Image
+        Box.Image = Image.FromFile(Pfad)
+        If Alt IsNot Nothing Then Alt.Dispose()
     End Sub
 #End Region
 #Region "Aktionen auf dem Spielbrett"
@@ -76,7 +81,7 @@ Public Class SpielChicagoHT
             Case 1 To 26
                 If AktivWürfel(1) Then
                     Wurf1 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                    BildSetzen(PictureBox1, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                     PictureBox1.Top -= 10
                     ' Reaches start + xNeigung at tick 26. With xNeigung1 = 52 the die moves 2 px
                     ' per tick from 96 to 148, while Top falls 260 px from 262 to 2.
@@ -84,13 +89,13 @@ Public Class SpielChicagoHT
                 End If
                 If AktivWürfel(2) Then
                     Wurf2 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                    BildSetzen(PictureBox2, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                     PictureBox2.Top -= 8
                     PictureBox2.Left = 134 + (xNeigung2 / 26) * xSchritt
                 End If
                 If AktivWürfel(3) Then
                     Wurf3 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                    BildSetzen(PictureBox3, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                     PictureBox3.Top -= 6
                     PictureBox3.Left = 172 + (xNeigung3 / 26) * xSchritt
                 End If
@@ -172,8 +177,8 @@ Public Class SpielChicagoHT
                 If AktivWürfel(i) Then WürfelAnzahl += 1
             Next
             ' Counts dice still in play after scoring. A turn ends on the last allowed throw or
-            ' when no die was set aside.
-            If Versuch = BestVersuche Or WürfelAnzahl = 3 Then
+            ' when no die remains in play.
+            If Versuch = BestVersuche Or WürfelAnzahl = 0 Then
                 If Wertung Then
                     If Punkte(Reihe) > BestPunkte Then
                         BestSpieler = Reihe : BestPunkte = Punkte(Reihe)
