@@ -93,6 +93,7 @@ Public Class SpielFaule6
                 ' The face is rerolled on every tick, so only the value drawn on tick 26 is
                 ' scored.
                 Wurf1 = CInt(Zufallszahl(1, 6))
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' The offset grows linearly and reaches the full xNeigung1 at tick 26. For
@@ -100,11 +101,13 @@ Public Class SpielFaule6
                 PictureBox1.Left = CInt(96 + xNeigung1 / 26 * xSchritt)
 
                 Wurf2 = CInt(Zufallszahl(1, 6))
+                If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = CInt(134 + xNeigung2 / 26 * xSchritt)
 
                 Wurf3 = CInt(Zufallszahl(1, 6))
+                If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
                 PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                 PictureBox3.Top = PictureBox3.Top - 6
                 PictureBox3.Left = CInt(172 + xNeigung3 / 26 * xSchritt)
