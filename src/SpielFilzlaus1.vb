@@ -73,7 +73,9 @@ Public Class SpielFilzlaus1
 
             Case 1 To 26
                 Wurf = Allgemein.Zufallszahl(1, 6)
+                Dim altesBild As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
+                If altesBild IsNot Nothing Then altesBild.Dispose()
                 PictureBox1.Top -= 10
                 ' The die drifts sideways until it reaches 134 + xNeigung; for example xNeigung 52
                 ' at step 13 gives 134 + 26 = 160.
