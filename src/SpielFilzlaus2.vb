@@ -34,7 +34,9 @@ Public Class SpielFilzlaus2
         Select Case xSchritt
             Case 1 To 26
                 Wurf = Zufallszahl(1, 6)
+                Dim altesBild As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\" & "Material\Würfel" & Wurf & ".jpg")
+                If altesBild IsNot Nothing Then altesBild.Dispose()
                 PictureBox1.Top -= 10
                 ' The drift is linear. With xNeigung = 52 at step 13, Left = 134 + 26 = 160.
                 PictureBox1.Left = 134 + (xNeigung / 26 * xSchritt)
@@ -64,10 +66,10 @@ Public Class SpielFilzlaus2
             If Versuch < BestVersuch Then
                 BestVersuch = Versuch
                 BestSpieler = Reihe
-                ' Setting Versuch to 10 makes the next NächsterSpieler call hand over to the
-                ' following player.
-                Versuch = 10
             End If
+            ' Setting Versuch to 10 makes the next NächsterSpieler call hand over to the
+            ' following player.
+            Versuch = 10
         End If
         NächsterSpieler()
     End Sub
