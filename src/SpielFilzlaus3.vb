@@ -60,7 +60,9 @@ Public Class SpielFilzlaus3
         Select Case xSchritt
             Case 1 To 26
                 Wurf = CInt(Zufallszahl(1, 6))
+                Dim altesBild As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
+                If altesBild IsNot Nothing Then altesBild.Dispose()
                 PictureBox1.Top = PictureBox1.Top - 10
                 PictureBox1.Left = CInt(134 + xNeigung / 26 * xSchritt)
             Case 37
