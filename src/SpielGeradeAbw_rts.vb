@@ -122,18 +122,24 @@ Public Class SpielGeradeAbwärts
         Select Case xSchritt
             Case 1 To 26
                 Wurf1 = Zufallszahl(1, 6)
+                Dim Alt As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                If Alt IsNot Nothing Then Alt.Dispose()
                 ' After 26 steps the Top values reach 2, 54 and 106.
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' The integer division result is rounded back to Integer. Example: with xNeigung1
                 ' = 100 at step 13, Left = 96 + 50 = 146.
                 PictureBox1.Left = 96 + (xNeigung1 / 26 * xSchritt)
                 Wurf2 = Zufallszahl(1, 6)
+                Alt = PictureBox2.Image
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                If Alt IsNot Nothing Then Alt.Dispose()
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = 134 + (xNeigung2 / 26 * xSchritt)
                 Wurf3 = Zufallszahl(1, 6)
+                Alt = PictureBox3.Image
                 PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                If Alt IsNot Nothing Then Alt.Dispose()
                 PictureBox3.Top = PictureBox3.Top - 6
                 PictureBox3.Left = 172 + (xNeigung3 / 26 * xSchritt)
             Case 37
