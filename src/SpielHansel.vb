@@ -68,7 +68,7 @@ Public Class SpielHansel
             ZahlChip(a).Visible = Belegt(a)
         Next
 
-        For a = 1 To BauchChips
+        For a = 1 To Math.Min(BauchChips, 40)
             Bauch(a).Visible = True
         Next
         For a = BauchChips + 1 To 40
@@ -98,9 +98,13 @@ Public Class SpielHansel
         Select Case xSchritt
             Case 1 To 26
                 Wurf1 = Zufallszahl(1, 6)
+                Dim AltBild1 As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                If AltBild1 IsNot Nothing Then AltBild1.Dispose()
                 Wurf2 = Zufallszahl(1, 6)
+                Dim AltBild2 As Drawing.Image = PictureBox2.Image
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                If AltBild2 IsNot Nothing Then AltBild2.Dispose()
 
                 ' After 26 ticks die 1 has risen 260 px (262 to 2) and die 2 has risen 208 px.
                 PictureBox1.Top = PictureBox1.Top - 10
