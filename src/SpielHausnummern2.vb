@@ -66,9 +66,11 @@ Public Class SpielHausnummern2
         Select Case xSchritt
             Case 1 To 26
                 Wurf = Zufallszahl(1, 6)
+                Dim AltesBild As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(
                     My.Application.Info.DirectoryPath + "\Material\" _
                     + "Würfel" + CStr(Wurf) + ".jpg")
+                If AltesBild IsNot Nothing Then AltesBild.Dispose()
                 PictureBox1.Top -= 10
                 ' The die drifts linearly to 134 + xNeigung at tick 26, so Left ends between 0 and
                 ' 268 while Top climbs from 262 to 2.
