@@ -95,7 +95,9 @@ Public Class SpielHerz
         Select Case xSchritt
             Case 1 To 26
                 Wurf = Zufallszahl(1, 6)
+                Dim altesBild As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
+                If altesBild IsNot Nothing Then altesBild.Dispose()
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' Left moves in even parts toward 134 + xNeigung. With xNeigung = 100, step 13
                 ' gives 134 + 100 / 26 * 13 = 184.
