@@ -84,19 +84,25 @@ Public Class SpielHoch
         Select Case xSchritt
             Case 1 To 26
                 Wurf1 = Zufallszahl(1, 6)
+                Dim Alt1 As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                If Alt1 IsNot Nothing Then Alt1.Dispose()
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' The drift reaches the full tilt at step 26. The tilt range -96 to 172 keeps the
                 ' 32-pixel die inside the 300-pixel box, from 0 to 268.
                 PictureBox1.Left = 96 + xNeigung1 / 26 * xSchritt
 
                 Wurf2 = Zufallszahl(1, 6)
+                Dim Alt2 As Drawing.Image = PictureBox2.Image
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                If Alt2 IsNot Nothing Then Alt2.Dispose()
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = 134 + xNeigung2 / 26 * xSchritt
 
                 Wurf3 = Zufallszahl(1, 6)
+                Dim Alt3 As Drawing.Image = PictureBox3.Image
                 PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                If Alt3 IsNot Nothing Then Alt3.Dispose()
                 PictureBox3.Top = PictureBox3.Top - 6
                 PictureBox3.Left = 172 + xNeigung3 / 26 * xSchritt
             ' Step 27 scores the throw. Ticks 28 to 36 leave the result on screen before step 37
