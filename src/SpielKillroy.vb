@@ -139,17 +139,23 @@ Public Class SpielKillroy
         Select Case xSchritt
             Case 1 To 26
                 Wurf1 = Allgemein.Zufallszahl(1, 6)
+                Dim xAlt As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                If xAlt IsNot Nothing Then xAlt.Dispose()
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' The division gives a fraction, which is rounded when assigned to Left. The full
                 ' drift is reached at step 26.
                 PictureBox1.Left = 96 + xNeigung1 / 26 * xSchritt
                 Wurf2 = Allgemein.Zufallszahl(1, 6)
+                xAlt = PictureBox2.Image
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                If xAlt IsNot Nothing Then xAlt.Dispose()
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = 134 + xNeigung2 / 26 * xSchritt
                 Wurf3 = Allgemein.Zufallszahl(1, 6)
+                xAlt = PictureBox3.Image
                 PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                If xAlt IsNot Nothing Then xAlt.Dispose()
                 PictureBox3.Top = PictureBox3.Top - 6
                 PictureBox3.Left = 172 + xNeigung3 / 26 * xSchritt
             Case 37
