@@ -121,14 +121,17 @@ Public Class SpielKleeblatt
             ' The face drawn in step 26 is the one that gets scored.
             Case 1 To 26
                 Wurf1 = Zufallszahl(1, 6)
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf1) + ".jpg")
                 PictureBox1.Top = PictureBox1.Top - 10
                 PictureBox1.Left = 96 + xNeigung1 / 26 * xSchritt
                 Wurf2 = Zufallszahl(1, 6)
+                If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf2) + ".jpg")
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = 134 + xNeigung2 / 26 * xSchritt
                 Wurf3 = Zufallszahl(1, 6)
+                If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
                 PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf3) + ".jpg")
                 PictureBox3.Top = PictureBox3.Top - 6
                 PictureBox3.Left = 172 + xNeigung3 / 26 * xSchritt
@@ -148,11 +151,12 @@ Public Class SpielKleeblatt
         If Vorrat <> 1 Then
             Select Case Wurf1 + Wurf2 + Wurf3
                 Case 1 To 10
-                    Punkte(Reihe) = Punkte(Reihe) + (a - 1)
-                    Vorrat = Vorrat - (a - 1)
+                    Dim n As Integer = Math.Min(a - 1, Vorrat - 1)
+                    Punkte(Reihe) = Punkte(Reihe) + n
+                    Vorrat = Vorrat - n
                 Case 12 To 18
                     For i = 1 To 15
-                        If Ausgeschieden(i) = False And i <> Reihe Then
+                        If Ausgeschieden(i) = False And i <> Reihe And Vorrat > 1 Then
                             Punkte(i) = Punkte(i) + 1
                             Vorrat = Vorrat - 1
                         End If

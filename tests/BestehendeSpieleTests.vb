@@ -118,6 +118,8 @@ Public Class BestehendeSpieleTests
 
     <Fact> Sub SpielKleeblatt()
         Spielen(New SpielKleeblatt())
+        ' Bei vier Spielern gehen je Wurf drei Chips aus dem Vorrat; er muss trotzdem bei einem enden.
+        Spielen(New SpielKleeblatt(), 0, 4)
     End Sub
 
     <Fact> Sub SpielKniffel()
