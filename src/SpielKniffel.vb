@@ -247,7 +247,15 @@ Public Class SpielKniffel
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Button1.Enabled = False
+        SpielerdatenAnzeigen()
         Würfeln()
+    End Sub
+
+    Private Sub BildLaden(Bild As PictureBox, Pfad As String)
+        Dim Alt As Drawing.Image = Bild.Image
+        Bild.Image = Bitmap.FromFile(Pfad)
+        If Alt IsNot Nothing Then Alt.Dispose()
     End Sub
 
     Public Sub Würfeln()
@@ -314,7 +322,7 @@ Public Class SpielKniffel
             Case 1 To 26
                 If WürfelAktiv1 = True Then
                     Wurf1 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox1.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf1) + ".jpg")
+                    BildLaden(PictureBox1, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf1) + ".jpg")
                     ' Over 26 steps die 1 rises 26 × 10 = 260 pixels, from Top 262 to 2. The other
                     ' dice rise less, down to 52 pixels for die 5.
                     PictureBox1.Top = PictureBox1.Top - 10
@@ -324,26 +332,26 @@ Public Class SpielKniffel
                 End If
                 If WürfelAktiv2 = True Then
                     Wurf2 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox2.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf2) + ".jpg")
+                    BildLaden(PictureBox2, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf2) + ".jpg")
                     PictureBox2.Top = PictureBox2.Top - 8
                     PictureBox2.Left = 96 + (xNeigung2 / 26) * xSchritt
                 End If
                 If WürfelAktiv3 = True Then
                     Wurf3 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox3.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf3) + ".jpg")
+                    BildLaden(PictureBox3, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf3) + ".jpg")
                     PictureBox3.Top = PictureBox3.Top - 6
                     PictureBox3.Left = 134 + (xNeigung3 / 26) * xSchritt
                 End If
                 If WürfelAktiv4 = True Then
                     Wurf4 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox4.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf4) + ".jpg")
+                    BildLaden(PictureBox4, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf4) + ".jpg")
                     PictureBox4.Top = PictureBox4.Top - 4
                     PictureBox4.Left = 172 + (xNeigung4 / 26) * xSchritt
                 End If
 
                 If WürfelAktiv5 = True Then
                     Wurf5 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox5.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf5) + ".jpg")
+                    BildLaden(PictureBox5, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf5) + ".jpg")
                     PictureBox5.Top = PictureBox5.Top - 2
                     PictureBox5.Left = 210 + (xNeigung5 / 26) * xSchritt
                 End If
@@ -635,26 +643,31 @@ Public Class SpielKniffel
     End Sub
 
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv4 = False
         PictureBox4.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\markierungen\dunkelgrau\Würfel" + CStr(Wurf4) + ".jpg")
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv1 = False
         PictureBox1.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\markierungen\dunkelgrau\Würfel" + CStr(Wurf1) + ".jpg")
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv2 = False
         PictureBox2.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\markierungen\dunkelgrau\Würfel" + CStr(Wurf2) + ".jpg")
     End Sub
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv3 = False
         PictureBox3.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\markierungen\dunkelgrau\Würfel" + CStr(Wurf3) + ".jpg")
     End Sub
 
     Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv5 = False
         PictureBox5.Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\markierungen\dunkelgrau\Würfel" + CStr(Wurf5) + ".jpg")
     End Sub
@@ -796,9 +809,8 @@ Public Class SpielKniffel
                 Felder(15 + (Spiel - 1) * 19).ForeColor = Color.RosyBrown
             End If
         Else
-            ' Same extra Kniffel count as in Eintragen, but for humans it is counted here, when
-            ' the offers are shown, not in FeldKlick.
-            If k5 = True Then ExtraKniffel(Reihe) = ExtraKniffel(Reihe) + 1
+            ' Same extra Kniffel count as in Eintragen, but for humans it is counted in
+            ' FeldKlick, when a box is chosen, not here.
         End If
 
         If Eintrag(16 + (Spiel - 1) * 19 + (Reihe - 1) * 114) = -1 Then
@@ -823,6 +835,7 @@ Public Class SpielKniffel
 
         ' Only offered boxes count; filled labels and labels of other games are RoyalBlue.
         If Felder(Feldnr).ForeColor <> Color.RosyBrown Then Exit Sub
+        If Eintrag(15 + (Spiel - 1) * 19 + (Reihe - 1) * 114) <> -1 And Wurf1 = Wurf2 And Wurf2 = Wurf3 And Wurf3 = Wurf4 And Wurf4 = Wurf5 Then ExtraKniffel(Reihe) = ExtraKniffel(Reihe) + 1
         Eintrag(Feldnr + (Reihe - 1) * 114) = Val(Felder(Feldnr).Text)
         PunkteBerechnen()
 
