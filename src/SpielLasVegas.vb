@@ -98,6 +98,7 @@ Public Class SpielLasVegas
                 Select Case xSchritt
                     Case 1 To 26
                         Wurf1 = Zufallszahl(1, 6)
+                        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                         PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                         ' 26 steps of 10 lift the die from Top 262 to 2.
                         PictureBox1.Top -= 10
@@ -105,6 +106,7 @@ Public Class SpielLasVegas
                         ' the one scored, and ticks 27 to 36 are a pause before scoring at 37.
                         PictureBox1.Left = 115 + (xNeigung1 / 26 * xSchritt)
                         Wurf2 = Zufallszahl(1, 6)
+                        If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                         PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                         PictureBox2.Top -= 8
                         PictureBox2.Left = 153 + (xNeigung2 / 26 * xSchritt)
@@ -117,6 +119,7 @@ Public Class SpielLasVegas
                 Select Case xSchritt
                     Case 1 To 26
                         Wurf1 = Zufallszahl(1, 6)
+                        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                         PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                         PictureBox1.Top -= 10
                         PictureBox1.Left = 134 + (xNeigung1 / 26 * xSchritt)
