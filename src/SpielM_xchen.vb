@@ -92,9 +92,11 @@ Public Class SpielMäxchen
             Case 37
                 Wurf1 = Zufallszahl(1, 6)
                 Wurf2 = Zufallszahl(1, 6)
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                 PictureBox1.Left = PictureBox3.Left
                 PictureBox1.Visible = True
+                If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                 PictureBox2.Left = PictureBox3.Left + 32
                 PictureBox2.Visible = True
@@ -424,7 +426,7 @@ Public Class SpielMäxchen
         ' announcer.
         If Ansagewert > Wurfwert Then
             MsgBox(SpielerName(VorReihe) + " hat gelogen.")
-            If Wurf1 = 1 And Wurf2 = 2 Or Wurf1 = 2 And Wurf2 = 1 Then
+            If Ansagewert = 221 Then
                 Punkte(VorReihe) += 2
                 Ansagewert = 0
             Else
