@@ -42,7 +42,9 @@ Public Class SpielMarathon
         Select Case xSchritt
             Case 1 To 26
                 Wurf = Zufallszahl(1, 6)
+                Dim altesBild As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
+                If altesBild IsNot Nothing Then altesBild.Dispose()
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' The "/" division is floating-point and the result is rounded into Left, so at
                 ' step 26 the die lies xNeigung px to the side; e.g. xNeigung -52 at step 13 gives
