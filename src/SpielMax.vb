@@ -31,7 +31,7 @@ Public Class SpielMax
         If Reihe > Spieler Then
             Würfeln()
         Else
-            If Versuch <> 1 Then
+            If Versuch > 0 Then
                 Button1.Enabled = True
             Else
                 Button1.Enabled = False
@@ -77,6 +77,12 @@ Public Class SpielMax
         Würfeln()
     End Sub
 
+    Private Sub BildSetzen(Box As PictureBox, Pfad As String)
+        Dim alt As Drawing.Image = Box.Image
+        Box.Image = Image.FromFile(Pfad)
+        If alt IsNot Nothing Then alt.Dispose()
+    End Sub
+
     ''' <summary>
     ''' Steps 1 to 26 move the active dice and steps 27 to 36 leave them resting before step 37
     ''' scores the throw. At step 26 each die has moved its full xNeigung sideways. Die 1 has risen
@@ -88,19 +94,19 @@ Public Class SpielMax
             Case 1 To 26
                 If AktivWürfel(1) Then
                     Wurf1 = Zufallszahl(1, 6)
-                    Me.PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                    BildSetzen(Me.PictureBox1, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                     Me.PictureBox1.Top = Me.PictureBox1.Top - 10
                     Me.PictureBox1.Left = 96 + (xNeigung1 / 26) * xSchritt
                 End If
                 If AktivWürfel(2) Then
                     Wurf2 = Zufallszahl(1, 6)
-                    Me.PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                    BildSetzen(Me.PictureBox2, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                     Me.PictureBox2.Top = Me.PictureBox2.Top - 8
                     Me.PictureBox2.Left = 134 + (xNeigung2 / 26) * xSchritt
                 End If
                 If AktivWürfel(3) Then
                     Wurf3 = Zufallszahl(1, 6)
-                    Me.PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                    BildSetzen(Me.PictureBox3, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                     Me.PictureBox3.Top = Me.PictureBox3.Top - 6
                     Me.PictureBox3.Left = 172 + (xNeigung3 / 26) * xSchritt
                 End If
@@ -126,7 +132,7 @@ Public Class SpielMax
                 ' The first player to stop early lowers MaxVersuch, and later players may throw no
                 ' more often than that.
                 If Versuch < MaxVersuch Then MaxVersuch = Versuch
-                If Punkte(Reihe) < BestPunkte Then
+                If BestSpieler = 0 Or Punkte(Reihe) < BestPunkte Then
                     BestSpieler = Reihe
                     BestPunkte = Punkte(Reihe)
                 End If
@@ -185,6 +191,7 @@ Public Class SpielMax
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Versuch = 3 makes Aufhören always score the turn instead of throwing again.
+        If Versuch < MaxVersuch Then MaxVersuch = Versuch
         Versuch = 3
         Call Aufhören()
     End Sub
@@ -195,7 +202,7 @@ Public Class SpielMax
         ' 41 is worse than any real result, so a player without a scored throw never beats a
         ' scored one. The strict less-than gives a tie to the lowest player number.
         MinPunkte = 41
-        SpielerdatenAnzeigen()
+        If Reihe <= UBound(SpielerName) Then SpielerdatenAnzeigen()
         Button1.Enabled = False
         Button2.Enabled = False
         Timer2.Enabled = False
@@ -266,7 +273,7 @@ Public Class SpielMax
         If Versuch = 3 Or f = 3 Then
             Punkte(Reihe) = (Würfelkombination())
             If Versuch < MaxVersuch Then MaxVersuch = Versuch
-            If Punkte(Reihe) > BestPunkte Then
+            If BestSpieler = 0 Or Punkte(Reihe) < BestPunkte Then
                 BestSpieler = Reihe
                 BestPunkte = Punkte(Reihe)
             End If
@@ -285,7 +292,7 @@ Public Class SpielMax
         ' A click only ever holds a die and never releases it. Dice become active again only when
         ' a turn is scored.
         If Timer1.Enabled Or Reihe > Spieler Then
-            If AktivWürfel(1) = False Then Exit Sub
+            Exit Sub
         End If
         AktivWürfel(1) = False
         SpielerdatenAnzeigen()
@@ -293,7 +300,7 @@ Public Class SpielMax
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         If Timer1.Enabled Or Reihe > Spieler Then
-            If AktivWürfel(2) = False Then Exit Sub
+            Exit Sub
         End If
         AktivWürfel(2) = False
         SpielerdatenAnzeigen()
@@ -301,7 +308,7 @@ Public Class SpielMax
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         If Timer1.Enabled Or Reihe > Spieler Then
-            If AktivWürfel(3) = False Then Exit Sub
+            Exit Sub
         End If
         AktivWürfel(3) = False
         SpielerdatenAnzeigen()
