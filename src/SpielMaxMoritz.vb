@@ -56,7 +56,7 @@ Public Class SpielMaxMoritz
 
         'Der dran beliegende Spieler ist ein Mensch
         If Reihe <= Spieler Then
-            If Versuch <> 1 Then Button1.Enabled = True Else Button1.Enabled = False
+            If Versuch <> 0 Then Button1.Enabled = True Else Button1.Enabled = False
             Button2.Enabled = True
             ' SpielZeit counts seconds only while Timer2 runs: from a throw until a human's turn
             ' starts or the round is scored.
@@ -128,7 +128,7 @@ Public Class SpielMaxMoritz
                     ' A new value is drawn on every step, so the value drawn at step 26 is the one
                     ' that counts.
                     Wurf1 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                    BildSetzen(PictureBox1, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
 
                     PictureBox1.Top = PictureBox1.Top - 10
                     ' At step 26 each die has moved by its full xNeigung. With the ranges set in
@@ -139,7 +139,7 @@ Public Class SpielMaxMoritz
 
                 If AktivWürfel(2) Then
                     Wurf2 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                    BildSetzen(PictureBox2, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
 
                     PictureBox2.Top = PictureBox2.Top - 8
                     PictureBox2.Left = 134 + (xNeigung2 / 26) * xSchritt
@@ -147,7 +147,7 @@ Public Class SpielMaxMoritz
 
                 If AktivWürfel(3) Then
                     Wurf3 = Allgemein.Zufallszahl(1, 6)
-                    PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                    BildSetzen(PictureBox3, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
 
                     PictureBox3.Top = PictureBox3.Top - 6
                     PictureBox3.Left = 172 + (xNeigung3 / 26) * xSchritt
@@ -163,6 +163,14 @@ Public Class SpielMaxMoritz
                 WurfAuswertung()
 
         End Select
+
+    End Sub
+
+    Private Sub BildSetzen(Box As PictureBox, Pfad As String)
+
+        Dim Alt As Drawing.Image = Box.Image
+        Box.Image = Image.FromFile(Pfad)
+        If Alt IsNot Nothing Then Alt.Dispose()
 
     End Sub
 
@@ -277,6 +285,10 @@ Public Class SpielMaxMoritz
         Dim Sieger, viel, a As Integer
 
         'Punkte korrekt vom letzten Spieler darstellen
+        Reihe = Reihe - 1
+        Do While Ausgeschieden(Reihe)
+            Reihe = Reihe - 1
+        Loop
         SpielerdatenAnzeigen()
 
         Button1.Enabled = False
