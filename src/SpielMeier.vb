@@ -115,7 +115,7 @@ Public Class SpielMeier
 
     Sub Auswertung()
         Dim maxEreignis As Integer = 0
-        Dim maxReihe As Integer
+        Dim maxReihe As Integer = 1
         For z As Integer = 1 To Spieler + Gegner
             ' The strict comparison gives a tie to the lowest seat number.
             If Ereignis(z) > maxEreignis Then
@@ -244,7 +244,7 @@ Public Class SpielMeier
 
                         ' Erstes generieren und anzeigen
                         Wurf1 = Zufallszahl(1, 6)
-                        PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                        WürfelbildSetzen(PictureBox1, Wurf1)
                         ' After 26 steps the die rises 260 pixels, from Top 262 to 2. The second
                         ' die moves 8 per step to 54, the third 6 per step to 106.
                         PictureBox1.Top = PictureBox1.Top - 10
@@ -254,13 +254,13 @@ Public Class SpielMeier
 
                         ' Zweites generieren und anzeigen
                         Wurf2 = Zufallszahl(1, 6)
-                        PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                        WürfelbildSetzen(PictureBox2, Wurf2)
                         PictureBox2.Top = PictureBox2.Top - 8
                         PictureBox2.Left = CInt(134 + (xNeigung2 / 26) * xSchritt)
 
                         ' Drittes generieren und anzeigen
                         Wurf3 = Zufallszahl(1, 6)
-                        PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                        WürfelbildSetzen(PictureBox3, Wurf3)
                         PictureBox3.Top = PictureBox3.Top - 6
                         PictureBox3.Left = CInt(172 + (xNeigung3 / 26) * xSchritt)
 
@@ -285,13 +285,13 @@ Public Class SpielMeier
 
                         ' Erstes generieren und anzeigen
                         Wurf1 = Zufallszahl(1, 6)
-                        PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                        WürfelbildSetzen(PictureBox1, Wurf1)
                         PictureBox1.Top = PictureBox1.Top - 10
                         PictureBox1.Left = CInt(115 + (xNeigung1 / 26) * xSchritt)
 
                         ' Zweites generieren und anzeigen
                         Wurf2 = Zufallszahl(1, 6)
-                        PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                        WürfelbildSetzen(PictureBox2, Wurf2)
                         PictureBox2.Top = PictureBox2.Top - 8
                         PictureBox2.Left = CInt(153 + (xNeigung2 / 26) * xSchritt)
 
@@ -314,7 +314,7 @@ Public Class SpielMeier
 
                         ' Erstes generieren und anzeigen
                         Wurf1 = Zufallszahl(1, 6)
-                        PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                        WürfelbildSetzen(PictureBox1, Wurf1)
                         PictureBox1.Top = PictureBox1.Top - 10
                         PictureBox1.Left = CInt(134 + (xNeigung1 / 26) * xSchritt)
 
@@ -330,6 +330,15 @@ Public Class SpielMeier
 
         End Select
 
+    End Sub
+
+    ' Lädt das Würfelbild und gibt das vorherige Bild frei
+    Private Sub WürfelbildSetzen(box As PictureBox, Augen As Integer)
+        Dim altesBild As Drawing.Image = box.Image
+        box.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Augen & ".jpg")
+        If altesBild IsNot Nothing Then
+            altesBild.Dispose()
+        End If
     End Sub
 
     ''' <summary>
