@@ -59,9 +59,13 @@ Public Class SpielPasch1 : Inherits System.Windows.Forms.Form
                 Wurf1 = Zufallszahl(1, 6)
                 ' Needs Würfel1.jpg to Würfel6.jpg under Material in the program folder; a missing
                 ' file throws here.
+                Dim AltesBild1 As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                If AltesBild1 IsNot Nothing Then AltesBild1.Dispose()
                 Wurf2 = Zufallszahl(1, 6)
+                Dim AltesBild2 As Drawing.Image = PictureBox2.Image
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                If AltesBild2 IsNot Nothing Then AltesBild2.Dispose()
                 ' After 26 steps this die has risen 260 pixels, from 262 to 2; the second die
                 ' rises 208.
                 PictureBox1.Top = PictureBox1.Top - 10
@@ -149,7 +153,7 @@ Public Class SpielPasch1 : Inherits System.Windows.Forms.Form
     End Sub
 
     Private Sub SpielPasch1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Reihe = 1
+        Reihe = 0
         SpielZeit = 0
         Gewinner = 0
         Runde = 0
