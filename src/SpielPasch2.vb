@@ -88,9 +88,13 @@ Public Class SpielPasch2
         Select Case xSchritt
             Case 1 To 26
                 Wurf1 = Zufallszahl(1, 6)
+                Dim altesBild1 As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                If altesBild1 IsNot Nothing Then altesBild1.Dispose()
                 Wurf2 = Zufallszahl(1, 6)
+                Dim altesBild2 As Drawing.Image = PictureBox2.Image
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                If altesBild2 IsNot Nothing Then altesBild2.Dispose()
 
                 PictureBox1.Top -= 10
                 ' The division is floating point and the result is rounded to Integer. Example:
