@@ -119,10 +119,14 @@ Public Class SpielPeter
         Select Case xSchritt
 
             Case 1 To 26
+                Dim alt1 As Drawing.Image = PictureBox1.Image
+                Dim alt2 As Drawing.Image = PictureBox2.Image
                 Wurf1 = Zufallszahl(1, 6)
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                 Wurf2 = Zufallszahl(1, 6)
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                If alt1 IsNot Nothing Then alt1.Dispose()
+                If alt2 IsNot Nothing Then alt2.Dispose()
 
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' The division is done in floating point and rounded on assignment. After 26 steps
