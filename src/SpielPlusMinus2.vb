@@ -48,7 +48,7 @@ Public Class SpielPlusMinus2
         Dim i As Integer
 
         Label1.Text = SpielerName(Reihe)
-        For i = 1 To Anzahl(Reihe)
+        For i = 1 To Math.Min(Anzahl(Reihe), 60)
             Chips(i).Visible = True
         Next
         For i = Anzahl(Reihe) + 1 To 60
@@ -65,12 +65,14 @@ Public Class SpielPlusMinus2
                 Select Case Würfel
                     Case 1
                         Wurf1 = Zufallszahl(1, 6)
+                        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                         PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                         PictureBox1.Top = PictureBox1.Top - 10
                         ' After step 26 the die has drifted sideways by the full xNeigung1.
                         PictureBox1.Left = 115 + xNeigung1 / 26 * xSchritt
                     Case 2
                         Wurf2 = Zufallszahl(1, 6)
+                        If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                         PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                         PictureBox2.Top = PictureBox2.Top - 8
                         PictureBox2.Left = 153 + xNeigung2 / 26 * xSchritt
