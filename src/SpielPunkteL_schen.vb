@@ -144,9 +144,13 @@ Public Class SpielPunkteLöschen
             Case 1 To 26
                 ' The faces drawn on tick 26 become the roll that is scored.
                 Wurf1 = Allgemein.Zufallszahl(1, 6)                 'Augenzahl für den Würfel festlegen
+                Dim altesBild1 As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                If altesBild1 IsNot Nothing Then altesBild1.Dispose()
                 Wurf2 = Allgemein.Zufallszahl(1, 6)                 'Augenzahl für den Würfel festlegen
+                Dim altesBild2 As Drawing.Image = PictureBox2.Image
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                If altesBild2 IsNot Nothing Then altesBild2.Dispose()
                 PictureBox1.Top = PictureBox1.Top - 10              'Gewisse Neigung einbauen, damit die Würfel in Fallrichtung
                 PictureBox1.Left = 115 + xNeigung1 / 26 * xSchritt
                 PictureBox2.Top = PictureBox2.Top - 8               'Gewisse Neigung einbauen, damit die Würfel in Fallrichtung
