@@ -59,6 +59,12 @@ Public Class SpielSequenzen
         Würfeln()
     End Sub
 
+    Private Sub BildSetzen(Box As PictureBox, Wurf As Integer)
+        Dim Alt As Drawing.Image = Box.Image
+        Box.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
+        If Alt IsNot Nothing Then Alt.Dispose()
+    End Sub
+
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         xSchritt = xSchritt + 1
         ' Steps 1 to 26 move and reroll the dice, 27 to 36 leave them still as a pause, and at 37
@@ -66,17 +72,17 @@ Public Class SpielSequenzen
         Select Case xSchritt
             Case 1 To 26
                 Wurf1 = Zufallszahl(1, 6)
-                PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                BildSetzen(PictureBox1, Wurf1)
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' The offset is spread over 26 steps, so step 26 lands on 96 + xNeigung1. For
                 ' example, xNeigung1 = 52 gives 122 at step 13.
                 PictureBox1.Left = 96 + (xNeigung1 / 26 * xSchritt)
                 Wurf2 = Zufallszahl(1, 6)
-                PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                BildSetzen(PictureBox2, Wurf2)
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = 134 + (xNeigung2 / 26 * xSchritt)
                 Wurf3 = Zufallszahl(1, 6)
-                PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                BildSetzen(PictureBox3, Wurf3)
                 PictureBox3.Top = PictureBox3.Top - 6
                 PictureBox3.Left = 172 + (xNeigung3 / 26 * xSchritt)
             Case 37
