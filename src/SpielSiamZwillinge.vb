@@ -75,22 +75,28 @@ Public Class SpielSiamZwillinge
     Timer1.Enabled = True
   End Sub
 
+  Private Sub BildSetzen(Box As PictureBox, Augen As Integer)
+    Dim Alt As Drawing.Image = Box.Image
+    Box.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Augen & ".jpg")
+    If Alt IsNot Nothing Then Alt.Dispose()
+  End Sub
+
   Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
     xSchritt = xSchritt + 1
     Select Case xSchritt
       ' Steps 1 to 26 animate, 27 to 36 leave the last faces showing, 37 scores them.
       Case 1 To 26
         Wurf1 = Allgemein.Zufallszahl(1, 6)
-        PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+        BildSetzen(PictureBox1, Wurf1)
         ' After 26 steps the dice stand at Top 2, 54 and 106.
         PictureBox1.Top = PictureBox1.Top - 10
         PictureBox1.Left = 96 + (xNeigung1 / 26) * xSchritt
         Wurf2 = Allgemein.Zufallszahl(1, 6)
-        PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+        BildSetzen(PictureBox2, Wurf2)
         PictureBox2.Top = PictureBox2.Top - 8
         PictureBox2.Left = 134 + (xNeigung2 / 26) * xSchritt
         Wurf3 = Allgemein.Zufallszahl(1, 6)
-        PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+        BildSetzen(PictureBox3, Wurf3)
         PictureBox3.Top = PictureBox3.Top - 6
         PictureBox3.Left = 172 + (xNeigung3 / 26) * xSchritt
       Case 37
