@@ -71,7 +71,9 @@ Public Class SpielSpatz
         Select Case xSchritt
             Case 1 To 26
                 Wurf = Zufallszahl(1, 6)
+                Dim AltesBild As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath + "\Material\Würfel" & Wurf & ".jpg")
+                If AltesBild IsNot Nothing Then AltesBild.Dispose()
                 PictureBox1.Top = PictureBox1.Top - 10
                 PictureBox1.Left = 134 + (xNeigung / 26) * xSchritt
             Case 37
@@ -120,15 +122,14 @@ Public Class SpielSpatz
     Sub Auswertung()
         Dim Best As Integer
         Dim BestPunkte As Integer
-        BestPunkte = 0
-        Best = 0
+        BestPunkte = Punkte(1)
+        Best = 1
 
         Timer1.Enabled = False
         Timer2.Enabled = False
 
         For i = 1 To Spieler + Gegner
-            ' Only a strictly higher score takes the lead, so ties go to the lower seat, and
-            ' scores of 0 or less never lead.
+            ' Only a strictly higher score takes the lead, so ties go to the lower seat.
             If Punkte(i) > BestPunkte Then
                 BestPunkte = Punkte(i)
                 Best = i
