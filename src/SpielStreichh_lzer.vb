@@ -18,6 +18,7 @@ Public Class SpielStreichhölzer
     Private Hölzer(20) As PictureBox
     Public SpielerName(15) As String
     Private xNeigung1, xNeigung2, xNeigung3, xSchritt, Wurf1, Wurf2, Wurf3 As Integer
+    Private Würfelbilder(6) As Drawing.Image
 
     Private Sub SpielStreichhölzer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim x As Integer
@@ -100,6 +101,13 @@ Public Class SpielStreichhölzer
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         SpielZeit += 1
     End Sub
+    Private Function Würfelbild(Augen As Integer) As Drawing.Image
+        If Würfelbilder(Augen) Is Nothing Then
+            Würfelbilder(Augen) =
+                Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Augen & ".jpg")
+        End If
+        Return Würfelbilder(Augen)
+    End Function
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         xSchritt += 1
         ' Steps 1-26 animate, steps 27-36 have no case and act as a pause, and the faces drawn at
@@ -107,19 +115,16 @@ Public Class SpielStreichhölzer
         Select Case xSchritt
             Case 1 To 26
                 Wurf1 = Zufallszahl(1, 6)
-                PictureBox1.Image =
-                    Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                PictureBox1.Image = Würfelbild(Wurf1)
                 ' Die 1 rises 26×10 = 260 pixels, from 262 to 2.
                 PictureBox1.Top = PictureBox1.Top - 10
                 PictureBox1.Left = 96 + (xNeigung1 / 26 * xSchritt)
                 Wurf2 = Zufallszahl(1, 6)
-                PictureBox2.Image =
-                    Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                PictureBox2.Image = Würfelbild(Wurf2)
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = 134 + (xNeigung2 / 26 * xSchritt)
                 Wurf3 = Zufallszahl(1, 6)
-                PictureBox3.Image =
-                    Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                PictureBox3.Image = Würfelbild(Wurf3)
                 PictureBox3.Top = PictureBox3.Top - 6
                 PictureBox3.Left = 172 + (xNeigung3 / 26 * xSchritt)
             Case 37
