@@ -79,7 +79,7 @@ Public Class SpielSultan
             Label3.Text = "Trumpf: " & Trumpf
         End If
         ' One box per chip of the current player, so a count above 40 has no box to show.
-        For z = 1 To SpielerChips(Reihe)            'Zu einem Spieler gehörige
+        For z = 1 To Math.Min(SpielerChips(Reihe), 40)            'Zu einem Spieler gehörige
             Chips(z).Visible = True
         Next
         For z = SpielerChips(Reihe) + 1 To 40       'Fremde Chips verbergen
@@ -107,7 +107,9 @@ Public Class SpielSultan
         Select Case xSchritt                                         'Abbrechen, falls der Endschritt vollzogen ist, ansonsten Weiterwerfen
             Case 1 To 26
                 Wurf = Allgemein.Zufallszahl(1, 6)                     'Würfelzahl
+                Dim AltesBild As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")  'Bilddatei gemäss dem Wurfresultat wählen
+                If AltesBild IsNot Nothing Then AltesBild.Dispose()
                 ' Twenty-six steps of 10 pixels lift the die from Top 262 to Top 2.
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' With xNeigung = 130, step 13 gives 134 + 5 * 13 = 199; the die ends 130 pixels
@@ -168,13 +170,15 @@ Public Class SpielSultan
                 End If
         End Select
         SpielerDatenAnzeigen()      'Aktualisieren des Schreibblocks auf Grund der in Gang gekommenen Spielhandlungen                
-        If SpielerChips(Reihe) = 0 Then             'Spieler der zu Null Chips hat, scheidet aus
-            MsgBox(SpielerName(Reihe) & " hat keine Chips mehr.")
+        Dim Verlierer As Integer = Reihe
+        If Sultan <> 0 AndAlso SpielerChips(Sultan) = 0 Then Verlierer = Sultan
+        If SpielerChips(Verlierer) = 0 Then             'Spieler der zu Null Chips hat, scheidet aus
+            MsgBox(SpielerName(Verlierer) & " hat keine Chips mehr.")
             Dim GrößteZahl As Integer = 0           'Gewinner ist der Spieler mit den meisten Chips
             Dim GrößterIndex As Integer = 0
             Timer1.Enabled = False                  'Das Spiel ist beendet, die Zeitgeber werden angehalten
             Timer2.Enabled = False
-            ' Chips only move between players, so when the roller has none, someone else holds
+            ' Chips only move between players, so when one player has none, someone else holds
             ' more than zero. The strict comparison gives a tie to the lower player number.
             For i As Integer = 1 To Me.Spieler + Gegner
                 If SpielerChips(i) > GrößteZahl Then
