@@ -187,9 +187,9 @@ Public Class SpielVaBanque
             Me.Close()
         Else
             'neustart
-            Reihe = 1
+            Reihe = 0
             Gewinner = 0
-            Wurf = 0
+            Wurf = 5
             For n = 1 To 15
                 Punkte(n) = 0
             Next
@@ -206,7 +206,7 @@ Public Class SpielVaBanque
         Label2.Text = Punkte(Reihe)
         Dim anzahifile As Int32
 
-        anzahifile = SpielerChips(Reihe)
+        anzahifile = Math.Min(SpielerChips(Reihe), 44)
         For n = 1 To anzahifile
             Chips(n).Visible = True
         Next
@@ -297,32 +297,32 @@ Public Class SpielVaBanque
             Case 1 To 26
                 If Wurf = 1 Then
                     Wurf1 = Zufallszahl(1, 6)
-                    PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                    BildSetzen(PictureBox1, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                     PictureBox1.Top = PictureBox1.Top - 10
                     ' Linear drift: with xNeigung1 = 100 at tick 13, Left = 58 + 50 = 108.
                     PictureBox1.Left = 58 + xNeigung1 / 26 * xSchritt
                 End If
                 If Wurf = 2 Then
                     Wurf2 = Zufallszahl(1, 6)
-                    PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                    BildSetzen(PictureBox2, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                     PictureBox2.Top = PictureBox2.Top - 8
                     PictureBox2.Left = 96 + xNeigung2 / 26 * xSchritt
                 End If
                 If Wurf = 3 Then
                     Wurf3 = Zufallszahl(1, 6)
-                    PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                    BildSetzen(PictureBox3, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                     PictureBox3.Top = PictureBox3.Top - 6
                     PictureBox3.Left = 134 + xNeigung3 / 26 * xSchritt
                 End If
                 If Wurf = 4 Then
                     Wurf4 = Zufallszahl(1, 6)
-                    PictureBox4.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf4 & ".jpg")
+                    BildSetzen(PictureBox4, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf4 & ".jpg")
                     PictureBox4.Top = PictureBox4.Top - 4
                     PictureBox4.Left = 172 + xNeigung4 / 26 * xSchritt
                 End If
                 If Wurf = 5 Then
                     Wurf5 = Zufallszahl(1, 6)
-                    PictureBox5.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf5 & ".jpg")
+                    BildSetzen(PictureBox5, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf5 & ".jpg")
                     PictureBox5.Top = PictureBox5.Top - 2
                     PictureBox5.Left = 210 + xNeigung5 / 26 * xSchritt
                 End If
@@ -331,6 +331,12 @@ Public Class SpielVaBanque
                 Timer1.Enabled = False
                 WurfAuswertung()
         End Select
+    End Sub
+
+    Private Sub BildSetzen(pb As PictureBox, pfad As String)
+        Dim alt As Drawing.Image = pb.Image
+        pb.Image = Image.FromFile(pfad)
+        If alt IsNot Nothing Then alt.Dispose()
     End Sub
 
     Sub WurfAuswertung()
