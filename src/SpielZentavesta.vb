@@ -120,7 +120,9 @@ Public Class SpielZentavesta
             Case 1 To 26 ' erste Neigung
                 ' Wurf1    
                 Wurf1 = Allgemein.Zufallszahl(1, 6)
+                Dim Alt1 As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                If Alt1 IsNot Nothing Then Alt1.Dispose()
                 PictureBox1.Top = PictureBox1.Top - 10
                 ' The die ends at 96 + xNeigung1 after step 26. For example, with xNeigung1 = 52,
                 ' step 13 puts it at 122.
@@ -128,13 +130,17 @@ Public Class SpielZentavesta
 
                 ' Wurf2
                 Wurf2 = Allgemein.Zufallszahl(1, 6)
+                Dim Alt2 As Drawing.Image = PictureBox2.Image
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                If Alt2 IsNot Nothing Then Alt2.Dispose()
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = 134 + xNeigung2 / 26 * xSchritt
 
                 ' Wurf3
                 Wurf3 = Allgemein.Zufallszahl(1, 6)
+                Dim Alt3 As Drawing.Image = PictureBox3.Image
                 PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                If Alt3 IsNot Nothing Then Alt3.Dispose()
                 PictureBox3.Top = PictureBox3.Top - 6
                 PictureBox3.Left = 172 + xNeigung3 / 26 * xSchritt
 
