@@ -183,12 +183,16 @@ Public Class SpielZwillinge
                 Wurf1 = Zufallszahl(1, 6) 'Neue Augenzahl auf der Oberseite des Würfels ermitteln
                 ' The faces drawn at step 26 are the ones scored. The files Material\Würfel<n>.jpg
                 ' must exist next to the program, or Image.FromFile throws.
+                Dim altesBild1 As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath _
                             & "\Material\Würfel" & Wurf1 & ".jpg")            'Bild von Augenzahl anzeigen (Bildfläche)
+                If altesBild1 IsNot Nothing Then altesBild1.Dispose()
                 '-------------Bestimmung d.Zahl auf Würfel___________________________________________________________
                 Wurf2 = Zufallszahl(1, 6)
+                Dim altesBild2 As Drawing.Image = PictureBox2.Image
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath _
                             & "\Material\Würfel" & Wurf2 & ".jpg")
+                If altesBild2 IsNot Nothing Then altesBild2.Dispose()
 
                 '-------------Bestimmung d. Lage nach Neigung1 + 2_____________________________________________
                 PictureBox1.Top = PictureBox1.Top - 10           'Aktuelle Y-Koordinate (Top) des Würfels
