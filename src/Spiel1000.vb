@@ -156,6 +156,7 @@ Schleifende:
                 Wurf1 = Zufallszahl(1, 6)
                 ' Loads Material\Würfel1.jpg to Würfel6.jpg from the program folder on every step.
                 ' A missing file throws and stops the roll.
+                If Me.PictureBox1.Image IsNot Nothing Then Me.PictureBox1.Image.Dispose()
                 Me.PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                 ' Over 26 steps die 1 rises 260 px from Top 262 to 2. Die 2 rises 208 px to 54 and
                 ' die 3 rises 156 px to 106.
@@ -166,11 +167,13 @@ Schleifende:
                 PictureBox1.Left = 96 + xNeigung1 / 26 * xSchritt
 
                 Wurf2 = Zufallszahl(1, 6)
+                If Me.PictureBox2.Image IsNot Nothing Then Me.PictureBox2.Image.Dispose()
                 Me.PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = 134 + xNeigung2 / 26 * xSchritt
 
                 Wurf3 = Zufallszahl(1, 6)
+                If Me.PictureBox3.Image IsNot Nothing Then Me.PictureBox3.Image.Dispose()
                 Me.PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                 PictureBox3.Top = PictureBox3.Top - 6
                 PictureBox3.Left = 172 + xNeigung3 / 26 * xSchritt

@@ -94,6 +94,7 @@ Public Class Spiel12_9
             Case 1 To 26
                 For k = 1 To 6
                     Wurf(k) = Zufallszahl(1, 6)
+                    If Würfel(k).Image IsNot Nothing Then Würfel(k).Image.Dispose()
                     Würfel(k).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf(k) & ".jpg")
                     Würfel(k).Top -= 12 - 2 * k
                     Würfel(k).Left = xStart(k) + xNeigung(k) / 26 * xSchritt

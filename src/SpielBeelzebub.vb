@@ -93,6 +93,7 @@ Public Class SpielBeelzebub
                     Wurf(k) = Zufallszahl(1, 6)
                     ' Der vierte Würfel ist der graue Beelzebub.
                     If k < 4 Then
+                        If Würfel(k).Image IsNot Nothing Then Würfel(k).Image.Dispose()
                         Würfel(k).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf(k) & ".jpg")
                     Else
                         Würfel(k).Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf(k) & ".jpg")

@@ -84,6 +84,7 @@ Public Class SpielLiebe
         Select Case xSchritt
             Case 1 To 26
                 Wurf = Zufallszahl(1, 6)
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
                 PictureBox1.Top = PictureBox1.Top - 10
                 PictureBox1.Left = 134 + (xNeigung / 26) * xSchritt

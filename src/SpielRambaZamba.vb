@@ -64,6 +64,7 @@ Public Class SpielRambaZamba
         Select Case xSchritt
             Case 1 To 26
                 Wurf = Allgemein.Zufallszahl(1, 6)
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
                 ' Rises 10 per tick: 26 ticks lift it from 262 to 2.
                 PictureBox1.Top = PictureBox1.Top - 10

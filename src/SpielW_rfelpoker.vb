@@ -246,6 +246,7 @@ Public Class SpielWürfelpoker
                 If WürfelAktiv1 = True Then
                     ' The picture for each value must exist under Material, because Image.FromFile
                     ' throws if the file is not found.
+                    If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                     Wurf1 = Zufallszahl(1, 6) : PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                     ' At tick 26 die 1 has risen 260 pixels (26 × 10) to Top 2 and reached 58 +
                     ' xNeigung1. The other dice rise 8, 6, 4 and 2 pixels per tick. The division
@@ -253,18 +254,22 @@ Public Class SpielWürfelpoker
                     PictureBox1.Top = PictureBox1.Top - 10 : PictureBox1.Left = 58 + (xNeigung1 / 26) * xSchritt        ' Korrektur. Approximiert den Weg des Würfels in einer graden Bewegung nach oben-seitlich
                 End If
                 If WürfelAktiv2 = True Then
+                    If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                     Wurf2 = Zufallszahl(1, 6) : PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                     PictureBox2.Top = PictureBox2.Top - 8 : PictureBox2.Left = 96 + (xNeigung2 / 26) * xSchritt
                 End If
                 If WürfelAktiv3 = True Then
+                    If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
                     Wurf3 = Zufallszahl(1, 6) : PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                     PictureBox3.Top = PictureBox3.Top - 6 : PictureBox3.Left = 134 + (xNeigung3 / 26) * xSchritt
                 End If
                 If WürfelAktiv4 = True Then
+                    If PictureBox4.Image IsNot Nothing Then PictureBox4.Image.Dispose()
                     Wurf4 = Zufallszahl(1, 6) : PictureBox4.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf4 & ".jpg")
                     PictureBox4.Top = PictureBox4.Top - 4 : PictureBox4.Left = 172 + (xNeigung4 / 26) * xSchritt
                 End If
                 If WürfelAktiv5 = True Then
+                    If PictureBox5.Image IsNot Nothing Then PictureBox5.Image.Dispose()
                     Wurf5 = Zufallszahl(1, 6) : PictureBox5.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf5 & ".jpg")
                     PictureBox5.Top = PictureBox5.Top - 2 : PictureBox5.Left = 210 + (xNeigung5 / 26) * xSchritt
                 End If
