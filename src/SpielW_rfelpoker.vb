@@ -184,6 +184,7 @@ Public Class SpielWürfelpoker
     Sub Würfeln()
 
         Button2.Enabled = False : Timer2.Enabled = True      ' Sicherheitsmaßnahmen
+        Button1.Enabled = False
 
         PictureBox1.Visible = True : PictureBox2.Visible = True : PictureBox3.Visible = True
         PictureBox4.Visible = True : PictureBox5.Visible = True    ' macht die Würfelbildersichtbar
@@ -528,26 +529,31 @@ Public Class SpielWürfelpoker
     ''' its value marks it.
     ''' </summary>
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv4 = False
         PictureBox4.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf4 & ".jpg")    ' markiert, dass dieser Würfel nicht mehr geworfen wird
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv1 = False
         PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf1 & ".jpg")    ' markiert, dass dieser Würfel nicht mehr geworfen wird
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv2 = False
         PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf2 & ".jpg")    ' markiert, dass dieser Würfel nicht mehr geworfen wird
     End Sub
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv3 = False
         PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf3 & ".jpg")    ' markiert, dass dieser Würfel nicht mehr geworfen wird
     End Sub
 
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
+        If Wurf = 0 Or Reihe > Spieler Then Exit Sub
         WürfelAktiv5 = False
         PictureBox5.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf5 & ".jpg")    ' markiert, dass dieser Würfel nicht mehr geworfen wird
     End Sub
