@@ -82,19 +82,19 @@ Public Class Spiel66_2
         ' values scored.
         Select Case xSchritt
             Case 1 To 26
-                Wurf1 = CInt(Zufallszahl(1, 6))
+                Wurf1 = Zufallszahl(1, 6)
                 If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                 PictureBox1.Top = PictureBox1.Top - 10
                 PictureBox1.Left = CInt(96 + xNeigung1 / 26 * xSchritt)
 
-                Wurf2 = CInt(Zufallszahl(1, 6))
+                Wurf2 = Zufallszahl(1, 6)
                 If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                 PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                 PictureBox2.Top = PictureBox2.Top - 8
                 PictureBox2.Left = CInt(134 + xNeigung2 / 26 * xSchritt)
 
-                Wurf3 = CInt(Zufallszahl(1, 6))
+                Wurf3 = Zufallszahl(1, 6)
                 If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
                 PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                 PictureBox3.Top = PictureBox3.Top - 6

@@ -103,7 +103,7 @@ Public Class SpielChicago2
         Select Case xSchritt
             Case 1 To 26
                 If AktivWürfel(1) Then
-                    Wurf1 = CInt(Zufallszahl(1, 6))
+                    Wurf1 = Zufallszahl(1, 6)
                     If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                     PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                     ' Die 1 rises 10 pixels per step, 260 in all, from Top 262 to 2. Dice 2 and 3
@@ -115,14 +115,14 @@ Public Class SpielChicago2
                     PictureBox1.Left = CInt(96 + xNeigung1 / 26 * xSchritt)
                 End If
                 If AktivWürfel(2) Then
-                    Wurf2 = CInt(Zufallszahl(1, 6))
+                    Wurf2 = Zufallszahl(1, 6)
                     If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
                     PictureBox2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                     PictureBox2.Top = PictureBox2.Top - 8
                     PictureBox2.Left = CInt(134 + xNeigung2 / 26 * xSchritt)
                 End If
                 If AktivWürfel(3) Then
-                    Wurf3 = CInt(Zufallszahl(1, 6))
+                    Wurf3 = Zufallszahl(1, 6)
                     If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
                     PictureBox3.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                     PictureBox3.Top = PictureBox3.Top - 6
@@ -250,9 +250,9 @@ Public Class SpielChicago2
         End If
         ' Each range is set so that the die's final Left lies between 0 and 268, whatever its
         ' start column of 96, 134 or 172.
-        xNeigung1 = CInt(Zufallszahl(-96, 172)) ' Negativ = Flug nach links 
-        xNeigung2 = CInt(Zufallszahl(-134, 134)) ' Negativ = Flug nach links 
-        xNeigung3 = CInt(Zufallszahl(-172, 96)) ' Negativ = Flug nach links 
+        xNeigung1 = Zufallszahl(-96, 172) ' Negativ = Flug nach links 
+        xNeigung2 = Zufallszahl(-134, 134) ' Negativ = Flug nach links 
+        xNeigung3 = Zufallszahl(-172, 96) ' Negativ = Flug nach links 
         xSchritt = 0
 
 

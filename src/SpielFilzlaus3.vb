@@ -40,7 +40,7 @@ Public Class SpielFilzlaus3
             Timer2.Enabled = True
             PictureBox1.Left = 134
             PictureBox1.Top = 262
-            xNeigung = CInt(Zufallszahl(-134, 134))
+            xNeigung = Zufallszahl(-134, 134)
             xSchritt = 0
             ' A computer player's wish comes from the parity of the current millisecond.
             If Now.Millisecond Mod 2 = 1 Then
@@ -59,7 +59,7 @@ Public Class SpielFilzlaus3
         ' xNeigung. Ticks 27 to 36 pause, and tick 37 scores the throw.
         Select Case xSchritt
             Case 1 To 26
-                Wurf = CInt(Zufallszahl(1, 6))
+                Wurf = Zufallszahl(1, 6)
                 Dim altesBild As Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
                 If altesBild IsNot Nothing Then altesBild.Dispose()
@@ -113,7 +113,7 @@ Public Class SpielFilzlaus3
         SpielerdatenAnzeigen()
         PictureBox1.Left = 134
         PictureBox1.Top = 262
-        xNeigung = CInt(Zufallszahl(-134, 134))
+        xNeigung = Zufallszahl(-134, 134)
         xSchritt = 0
         Timer1.Enabled = True
         Timer2.Enabled = True
@@ -163,7 +163,7 @@ Public Class SpielFilzlaus3
         SpielerdatenAnzeigen()
         PictureBox1.Left = 134
         PictureBox1.Top = 262
-        xNeigung = CInt(Zufallszahl(-134, 134))
+        xNeigung = Zufallszahl(-134, 134)
         xSchritt = 0
         Timer1.Enabled = True
         Timer2.Enabled = True
