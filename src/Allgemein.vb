@@ -1,13 +1,13 @@
 Partial Public Class Allgemein
 
-    Public Shared Tester As New Random(DateTime.Now.Millisecond)
+    Public Shared Zufallsgenerator As New Random(DateTime.Now.Millisecond)
 
     ''' <summary>
     ''' Random.Next excludes its upper bound, so BisZahl + 1 makes BisZahl itself reachable.
     ''' </summary>
     Public Shared Function Zufallszahl(VonZahl As Long, BisZahl As Long) As Long
 
-        Return Tester.Next(VonZahl, BisZahl + 1)
+        Return Zufallsgenerator.Next(VonZahl, BisZahl + 1)
 
     End Function
 
