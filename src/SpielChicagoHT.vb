@@ -116,10 +116,10 @@ Public Class SpielChicagoHT
                 ChicagoDialog.ShowDialog()
                 ' In low mode BestPunkte starts at Integer.MaxValue, so the first finished sum
                 ' always becomes the best.
-                If ChicagoDialog.DialogResult = DialogResult.Cancel Then Wertung = False : BestPunkte = 2147483647
+                If ChicagoDialog.DialogResult = DialogResult.Cancel Then Wertung = False : BestPunkte = Integer.MaxValue
                 If ChicagoDialog.DialogResult = DialogResult.OK Then Wertung = True
             Else
-                If (Wurf1 + Wurf2 + Wurf3) > 3 And (Wurf1 + Wurf2 + Wurf3) < 8 Then Wertung = False : BestPunkte = 2147483647 Else Wertung = True
+                If (Wurf1 + Wurf2 + Wurf3) > 3 And (Wurf1 + Wurf2 + Wurf3) < 8 Then Wertung = False : BestPunkte = Integer.MaxValue Else Wertung = True
             End If
 
         End If
