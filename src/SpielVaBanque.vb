@@ -204,10 +204,10 @@ Public Class SpielVaBanque
     Sub SpielerdatenAnzeigen()
         Label1.Text = SpielerName(Reihe)
         Label2.Text = Punkte(Reihe)
-        Dim anzahifile As Int32
+        Dim SichtbareChips As Int32
 
-        anzahifile = Math.Min(SpielerChips(Reihe), 44)
-        For n = 1 To anzahifile
+        SichtbareChips = Math.Min(SpielerChips(Reihe), 44)
+        For n = 1 To SichtbareChips
             Chips(n).Visible = True
         Next
 
