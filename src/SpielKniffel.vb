@@ -162,7 +162,7 @@ Public Class SpielKniffel
     Public Sub SpielerdatenAnzeigen()
         Dim x As Integer
         Dim Ergebnis As Integer
-        Dim dummy As Integer
+        Dim Spalte As Integer
 
         Label1.Text = Spielername(Reihe)
 
@@ -201,16 +201,16 @@ Public Class SpielKniffel
         Next
         ListView1.Items.Add("Summe")
         ListView1.Items(ListView1.Items.Count - 1).BackColor = Color.Yellow
-        dummy = 0
+        Spalte = 0
 
         For x = 1 To 15
             If Ausgeschieden(x) = False Then
                 Ergebnis = 0
-                dummy = dummy + 1
-                ' Sums items 0 to 6, i.e. the six game totals plus the bonus row. dummy is this
+                Spalte = Spalte + 1
+                ' Sums items 0 to 6, i.e. the six game totals plus the bonus row. Spalte is this
                 ' player's sub item index, since sub item 0 is the row label.
                 For ss = 1 To 7
-                    Ergebnis = Ergebnis + Val(ListView1.Items(ss - 1).SubItems(dummy).Text)
+                    Ergebnis = Ergebnis + Val(ListView1.Items(ss - 1).SubItems(Spalte).Text)
                 Next
                 ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Ergebnis)
             End If
