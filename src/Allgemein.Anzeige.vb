@@ -135,4 +135,13 @@ Partial Public Class Allgemein
         Return Text.Remove(Start - 1, Math.Min(Anzahl, Len(Text) - Start + 1))
     End Function
 
+    ''' <summary>
+    ''' Zeigt das Bild aus Pfad in Box und gibt das vorige Bild frei.
+    ''' </summary>
+    Public Shared Sub BildSetzen(Box As PictureBox, Pfad As String)
+        Dim Alt As Drawing.Image = Box.Image
+        Box.Image = Image.FromFile(Pfad)
+        If Alt IsNot Nothing Then Alt.Dispose()
+    End Sub
+
 End Class

@@ -57,11 +57,6 @@ Public Class Spiel10000
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Würfeln()
     End Sub
-    Private Sub BildLaden(Bild As PictureBox, Pfad As String)
-        Dim Alt As Drawing.Image = Bild.Image
-        Bild.Image = Image.FromFile(Pfad)
-        If Alt IsNot Nothing Then Alt.Dispose()
-    End Sub
     ''' <summary>
     ''' Held dice keep their position and face. Only active dice go back to the start row.
     ''' </summary>
@@ -120,7 +115,7 @@ Public Class Spiel10000
                     ' The face is redrawn on every tick, so the value drawn on tick 26 is the
                     ' result of the roll.
                     Wurf1 = Zufallszahl(1, 6)
-                    BildLaden(PictureBox1, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                    BildSetzen(PictureBox1, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                     PictureBox1.Top -= 10
                     ' On tick 26 the factor xSchritt / 26 is 1, so the die ends exactly at start +
                     ' xNeigung1.
@@ -128,25 +123,25 @@ Public Class Spiel10000
                 End If
                 If WürfelAktiv2 Then
                     Wurf2 = Zufallszahl(1, 6)
-                    BildLaden(PictureBox2, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                    BildSetzen(PictureBox2, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                     PictureBox2.Top -= 8
                     PictureBox2.Left = 96 + (xNeigung2 / 26) * xSchritt
                 End If
                 If WürfelAktiv3 Then
                     Wurf3 = Zufallszahl(1, 6)
-                    BildLaden(PictureBox3, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                    BildSetzen(PictureBox3, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                     PictureBox3.Top -= 6
                     PictureBox3.Left = 134 + (xNeigung3 / 26) * xSchritt
                 End If
                 If WürfelAktiv4 Then
                     Wurf4 = Zufallszahl(1, 6)
-                    BildLaden(PictureBox4, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf4 & ".jpg")
+                    BildSetzen(PictureBox4, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf4 & ".jpg")
                     PictureBox4.Top -= 4
                     PictureBox4.Left = 172 + (xNeigung4 / 26) * xSchritt
                 End If
                 If WürfelAktiv5 Then
                     Wurf5 = Zufallszahl(1, 6)
-                    BildLaden(PictureBox5, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf5 & ".jpg")
+                    BildSetzen(PictureBox5, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf5 & ".jpg")
                     PictureBox5.Top -= 2
                     PictureBox5.Left = 210 + (xNeigung5 / 26) * xSchritt
                 End If

@@ -118,12 +118,6 @@ Public Class SpielChicago
         Würfeln()
     End Sub
 
-    Private Sub WürfelbildSetzen(Box As PictureBox, Pfad As String)
-        Dim Alt As Drawing.Image = Box.Image
-        Box.Image = Image.FromFile(Pfad)
-        If Alt IsNot Nothing Then Alt.Dispose()
-    End Sub
-
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         'Hier wird die eigentliche Würfelanimation ausgewertet.
         xSchritt = xSchritt + 1
@@ -134,7 +128,7 @@ Public Class SpielChicago
             Case 1 To 26
                 If AktivWürfel(1) = True Then
                     Wurf1 = Zufallszahl(1, 6)
-                    WürfelbildSetzen(PictureBox1, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
+                    BildSetzen(PictureBox1, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf1 & ".jpg")
                     PictureBox1.Top = PictureBox1.Top - 10
                     ' This interpolates toward the start plus xNeigung1. For example, with
                     ' xNeigung1 = 52 the die moves 2 px per tick and ends at Left 148.
@@ -142,13 +136,13 @@ Public Class SpielChicago
                 End If
                 If AktivWürfel(2) = True Then
                     Wurf2 = Zufallszahl(1, 6)
-                    WürfelbildSetzen(PictureBox2, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
+                    BildSetzen(PictureBox2, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf2 & ".jpg")
                     PictureBox2.Top = PictureBox2.Top - 8
                     PictureBox2.Left = 134 + (xNeigung2 / 26) * xSchritt
                 End If
                 If AktivWürfel(3) = True Then
                     Wurf3 = Zufallszahl(1, 6)
-                    WürfelbildSetzen(PictureBox3, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
+                    BildSetzen(PictureBox3, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf3 & ".jpg")
                     PictureBox3.Top = PictureBox3.Top - 6
                     PictureBox3.Left = 172 + (xNeigung3 / 26) * xSchritt
                 End If

@@ -61,11 +61,6 @@ Public Class SpielChicagoHT
         If AktivWürfel(2) = False Then BildSetzen(PictureBox2, My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf2 & ".jpg")
         If AktivWürfel(3) = False Then BildSetzen(PictureBox3, My.Application.Info.DirectoryPath & "\markierungen\dunkelgrau\Würfel" & Wurf3 & ".jpg")
     End Sub
-    Private Sub BildSetzen(Box As PictureBox, Pfad As String)
-        Dim Alt As Drawing.Image = Box.Image
-        Box.Image = Image.FromFile(Pfad)
-        If Alt IsNot Nothing Then Alt.Dispose()
-    End Sub
 #End Region
 #Region "Aktionen auf dem Spielbrett"
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click                                                       'Würfelbutton

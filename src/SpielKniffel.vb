@@ -252,12 +252,6 @@ Public Class SpielKniffel
         Würfeln()
     End Sub
 
-    Private Sub BildLaden(Bild As PictureBox, Pfad As String)
-        Dim Alt As Drawing.Image = Bild.Image
-        Bild.Image = Bitmap.FromFile(Pfad)
-        If Alt IsNot Nothing Then Alt.Dispose()
-    End Sub
-
     Public Sub Würfeln()
 
         Button2.Enabled = False
@@ -322,7 +316,7 @@ Public Class SpielKniffel
             Case 1 To 26
                 If WürfelAktiv1 = True Then
                     Wurf1 = Allgemein.Zufallszahl(1, 6)
-                    BildLaden(PictureBox1, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf1) + ".jpg")
+                    BildSetzen(PictureBox1, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf1) + ".jpg")
                     ' Over 26 steps die 1 rises 26 × 10 = 260 pixels, from Top 262 to 2. The other
                     ' dice rise less, down to 52 pixels for die 5.
                     PictureBox1.Top = PictureBox1.Top - 10
@@ -332,26 +326,26 @@ Public Class SpielKniffel
                 End If
                 If WürfelAktiv2 = True Then
                     Wurf2 = Allgemein.Zufallszahl(1, 6)
-                    BildLaden(PictureBox2, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf2) + ".jpg")
+                    BildSetzen(PictureBox2, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf2) + ".jpg")
                     PictureBox2.Top = PictureBox2.Top - 8
                     PictureBox2.Left = 96 + (xNeigung2 / 26) * xSchritt
                 End If
                 If WürfelAktiv3 = True Then
                     Wurf3 = Allgemein.Zufallszahl(1, 6)
-                    BildLaden(PictureBox3, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf3) + ".jpg")
+                    BildSetzen(PictureBox3, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf3) + ".jpg")
                     PictureBox3.Top = PictureBox3.Top - 6
                     PictureBox3.Left = 134 + (xNeigung3 / 26) * xSchritt
                 End If
                 If WürfelAktiv4 = True Then
                     Wurf4 = Allgemein.Zufallszahl(1, 6)
-                    BildLaden(PictureBox4, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf4) + ".jpg")
+                    BildSetzen(PictureBox4, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf4) + ".jpg")
                     PictureBox4.Top = PictureBox4.Top - 4
                     PictureBox4.Left = 172 + (xNeigung4 / 26) * xSchritt
                 End If
 
                 If WürfelAktiv5 = True Then
                     Wurf5 = Allgemein.Zufallszahl(1, 6)
-                    BildLaden(PictureBox5, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf5) + ".jpg")
+                    BildSetzen(PictureBox5, My.Application.Info.DirectoryPath + "\Material\Würfel" + CStr(Wurf5) + ".jpg")
                     PictureBox5.Top = PictureBox5.Top - 2
                     PictureBox5.Left = 210 + (xNeigung5 / 26) * xSchritt
                 End If

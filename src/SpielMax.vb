@@ -77,12 +77,6 @@ Public Class SpielMax
         Würfeln()
     End Sub
 
-    Private Sub BildSetzen(Box As PictureBox, Pfad As String)
-        Dim alt As Drawing.Image = Box.Image
-        Box.Image = Image.FromFile(Pfad)
-        If alt IsNot Nothing Then alt.Dispose()
-    End Sub
-
     ''' <summary>
     ''' Steps 1 to 26 move the active dice and steps 27 to 36 leave them resting before step 37
     ''' scores the throw. At step 26 each die has moved its full xNeigung sideways. Die 1 has risen

@@ -166,14 +166,6 @@ Public Class SpielMaxMoritz
 
     End Sub
 
-    Private Sub BildSetzen(Box As PictureBox, Pfad As String)
-
-        Dim Alt As Drawing.Image = Box.Image
-        Box.Image = Image.FromFile(Pfad)
-        If Alt IsNot Nothing Then Alt.Dispose()
-
-    End Sub
-
     Public Sub WurfAuswertung()
 
         Dim a, f As Integer

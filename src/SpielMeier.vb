@@ -334,11 +334,7 @@ Public Class SpielMeier
 
     ' Lädt das Würfelbild und gibt das vorherige Bild frei
     Private Sub WürfelbildSetzen(box As PictureBox, Augen As Integer)
-        Dim altesBild As Drawing.Image = box.Image
-        box.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Augen & ".jpg")
-        If altesBild IsNot Nothing Then
-            altesBild.Dispose()
-        End If
+        BildSetzen(box, My.Application.Info.DirectoryPath & "\Material\Würfel" & Augen & ".jpg")
     End Sub
 
     ''' <summary>

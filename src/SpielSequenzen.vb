@@ -60,9 +60,7 @@ Public Class SpielSequenzen
     End Sub
 
     Private Sub BildSetzen(Box As PictureBox, Wurf As Integer)
-        Dim Alt As Drawing.Image = Box.Image
-        Box.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
-        If Alt IsNot Nothing Then Alt.Dispose()
+        Allgemein.BildSetzen(Box, My.Application.Info.DirectoryPath & "\Material\Würfel" & Wurf & ".jpg")
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick

@@ -76,9 +76,7 @@ Public Class SpielSiamZwillinge
   End Sub
 
   Private Sub BildSetzen(Box As PictureBox, Augen As Integer)
-    Dim Alt As Drawing.Image = Box.Image
-    Box.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Material\Würfel" & Augen & ".jpg")
-    If Alt IsNot Nothing Then Alt.Dispose()
+    Allgemein.BildSetzen(Box, My.Application.Info.DirectoryPath & "\Material\Würfel" & Augen & ".jpg")
   End Sub
 
   Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick

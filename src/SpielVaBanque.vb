@@ -333,12 +333,6 @@ Public Class SpielVaBanque
         End Select
     End Sub
 
-    Private Sub BildSetzen(pb As PictureBox, pfad As String)
-        Dim alt As Drawing.Image = pb.Image
-        pb.Image = Image.FromFile(pfad)
-        If alt IsNot Nothing Then alt.Dispose()
-    End Sub
-
     Sub WurfAuswertung()
         Dim Wertx As Boolean
 
