@@ -72,9 +72,11 @@ Public Class MarathonTests
                 Registrierungen += 1
                 CType(f, LoginForm1).Cancel.PerformClick()
             ElseIf TypeOf f Is PrintPreviewDialog Then
-                ' Die Seiten entstehen, wenn die Vorschau sich zeichnet.
+                ' Die Seiten entstehen, wenn die Vorschau sich zeichnet; danach Drucken, wie der
+                ' Knopf der Vorschau es tut.
                 Vorschauen += 1
                 CType(f, PrintPreviewDialog).PrintPreviewControl.Refresh()
+                CType(f, PrintPreviewDialog).Document.Print()
                 f.Close()
             ElseIf TypeOf f Is AboutBox1 Then
                 f.Close()
@@ -217,8 +219,8 @@ Public Class MarathonTests
         Marathon(Sub() s.Button3.PerformClick())
         Assert.True(Tabellen(0).Siegerehrung)
         Assert.Equal(1, Vorschauen)
-        ' Eine Seite je Mensch: Bernd (Platz 1) und Anna (Platz 3).
-        Assert.Equal(2, Urkunden)
+        ' Eine Seite je Mensch, in der Vorschau und im Druck: Bernd (Platz 1) und Anna (Platz 3).
+        Assert.Equal(4, Urkunden)
         Dim Namen = CType(GetType(Hauptfenster).GetField("SpielerName", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(h), String())
         Assert.Equal({"Bernd", "Gegner 1", "Anna", "Gegner 2"}, Namen.Skip(1).Take(4).ToArray())
         ' Die volle Distanz speichert nicht mehr.
