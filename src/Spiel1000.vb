@@ -84,6 +84,12 @@ Schleifende:
             Dim Unentschieden = MsgBox("Da es diese Runde keinen Gewinner gab, muss das Spiel nochmal gespielt werden.")
 
             'Setzt alles zurück
+            For i% = 1 To 15
+                Zahl1(i) = 0
+                Zahl2(i) = 0
+                Zahl3(i) = 0
+                Zahl4(i) = 0
+            Next i
             Reihe = 0
             ' Gewinner stays 0 on a restart, so Spiel1000_Closing keeps refusing to close.
             Gewinner = 0

@@ -228,7 +228,8 @@ Public Class SpielChicagoHT
         ' loser.
         Dim LetzteSpieler As Integer = Integer.MaxValue, Verlierer As Integer, Aktive As Integer, Aktiver As Integer, BestSpielerP As Integer = 0
 
-        SpielerdatenAnzeigen()
+        ' Reihe arrives one past the last seat, past the arrays with 15 seats; the last seat is shown.
+        Reihe = Spieler + Gegner : SpielerdatenAnzeigen()
         Button1.Enabled = False : Button2.Enabled = False : Timer2.Enabled = False
         For i = 1 To Spieler + Gegner
             If Not Ausgeschieden(i) Then
@@ -347,17 +348,17 @@ Public Class SpielChicagoHT
     End Sub
 #End Region
     ''' <summary>
-    ''' Ignored while the dice are moving, on computer turns, or for a die already set aside. Here 1
-    ''' and 6 always count 100 and 60, whatever Wertung is.
+    ''' Ignored while the dice are moving, on computer turns, or for a die already set aside. In
+    ''' high mode 1 and 6 count 100 and 60; in low mode every die counts its face value.
     ''' </summary>
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         If Timer1.Enabled Or Reihe > Spieler Or AktivWürfel(1) = False Then Exit Sub
         AktivWürfel(1) = False
         Select Case Wurf1
             Case 1
-                Punkte(Reihe) += 100
+                Punkte(Reihe) += If(Wertung, 100, 1)
             Case 6
-                Punkte(Reihe) += 60
+                Punkte(Reihe) += If(Wertung, 60, 6)
             Case Else
                 Punkte(Reihe) += Wurf1
         End Select
@@ -368,9 +369,9 @@ Public Class SpielChicagoHT
         AktivWürfel(2) = False
         Select Case Wurf2
             Case 1
-                Punkte(Reihe) += 100
+                Punkte(Reihe) += If(Wertung, 100, 1)
             Case 6
-                Punkte(Reihe) += 60
+                Punkte(Reihe) += If(Wertung, 60, 6)
             Case Else
                 Punkte(Reihe) += Wurf2
         End Select
@@ -381,9 +382,9 @@ Public Class SpielChicagoHT
         AktivWürfel(3) = False
         Select Case Wurf3
             Case 1
-                Punkte(Reihe) += 100
+                Punkte(Reihe) += If(Wertung, 100, 1)
             Case 6
-                Punkte(Reihe) += 60
+                Punkte(Reihe) += If(Wertung, 60, 6)
             Case Else
                 Punkte(Reihe) += Wurf3
         End Select

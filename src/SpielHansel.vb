@@ -56,7 +56,7 @@ Public Class SpielHansel
     Sub SpielerDatenAnzeigen()
         Label1.Text = SpielerName(Reihe)
         Dim a As Integer
-        For a = 1 To Chips(Reihe)
+        For a = 1 To Math.Min(Chips(Reihe), 40)
             Vorrat(a).Visible = True
         Next
 

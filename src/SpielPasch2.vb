@@ -72,7 +72,7 @@ Public Class SpielPasch2
         Label2.Text = "Runde: " & Runde
         Label3.Text = "Wurf: " & Versuch
 
-        For n = 1 To Punkte(Reihe)
+        For n = 1 To Math.Min(Punkte(Reihe), 56)
             Chips(n).Visible = True
         Next
 

@@ -70,7 +70,7 @@ Public Class SpielPeter
 
         Label1.Text = SpielerName(Reihe)
 
-        For i = 1 To Chips(Reihe)
+        For i = 1 To Math.Min(Chips(Reihe), 40)
             Vorrat(i).Visible = True
         Next
 
@@ -82,7 +82,7 @@ Public Class SpielPeter
             ZahlChip(i).Visible = Belegt(i)
         Next
 
-        For i = 1 To BauchChips
+        For i = 1 To Math.Min(BauchChips, 40)
             Bauch(i).Visible = True
         Next
 

@@ -80,9 +80,9 @@ Public Class SpielWürfelpoker
 
         Dim i As Integer
 
-        ' Chips holds indices 1 to 60, so the count shown must stay at most 60, or Chips(61)
-        ' fails. With zero chips the first loop does not run and all 60 are hidden.
-        For i = 1 To Spielerchips(Reihe) Step 1     ' Chips des aktiven Spielers sichtbar machen
+        ' Chips holds indices 1 to 60, so at most 60 are shown, even when a player holds more.
+        ' With zero chips the first loop does not run and all 60 are hidden.
+        For i = 1 To Math.Min(Spielerchips(Reihe), 60) Step 1     ' Chips des aktiven Spielers sichtbar machen
             Chips(i).Visible = True
         Next i
 
@@ -370,13 +370,14 @@ Public Class SpielWürfelpoker
 
         '  wertet zwei Paare aus
 
+        ' The higher pair is the first digit and the lower pair the second, then the single.
         Typ = 0
-        WurfPunkte = 0
+        WurfPunkte = 2
         Dim Zweier As Integer = 0
         For i = 6 To 1 Step -1
             If w(i) = 2 Then
                 Typ = Typ + 1
-                WurfPunkte = 2 + i / (7 ^ Typ)
+                WurfPunkte = WurfPunkte + i / (7 ^ Typ)
                 Zweier = Zweier + 1
             End If
         Next i

@@ -37,14 +37,16 @@ Module Spielhilfe
     ''' Zeigt Fenster modal, bis es schließt, während Helfer alle 10 ms läuft. Nach Frist Sekunden
     ''' wird Gewinner auf −1 gesetzt und das Fenster geschlossen, so dass der Test scheitert.
     ''' Mono lässt einen Timer nicht erneut ticken, solange sein Tick läuft: zeigt ein Tick von
-    ''' Spielzug eine Meldung, schließt Wächter sie.
+    ''' Spielzug eine Meldung, schließt Wächter sie, und einen Dialog des Spiels beantwortet
+    ''' Wächter mit Antworten.
     ''' </summary>
-    Sub Zeigen(Fenster As Object, Optional Helfer As Action = Nothing)
+    Sub Zeigen(Fenster As Object, Optional Helfer As Action = Nothing, Optional Antworten As Action = Nothing)
         Dim Start As Date = Now
         Dim Wächter As New Timer With {.Interval = 10}
         Dim Spielzug As New Timer With {.Interval = 10}
         AddHandler Wächter.Tick, Sub()
                                      MeldungenSchließen()
+                                     If Antworten IsNot Nothing Then Antworten()
                                      If (Now - Start).TotalSeconds > Frist And Fenster.Visible Then
                                          Fenster.Gewinner = -1
                                          Fenster.Close()
@@ -82,9 +84,10 @@ Module Spielhilfe
 
     ''' <summary>
     ''' Spielt das Spiel mit Spieler Menschen und Gegner Computerspielern (Helfer spielt für die
-    ''' Menschen) und prüft, dass ein Gewinner aus 1 bis Spieler + Gegner feststeht.
+    ''' Menschen, Antworten für ihre Dialoge) und prüft, dass ein Gewinner aus 1 bis Spieler +
+    ''' Gegner feststeht.
     ''' </summary>
-    Function Spielen(Spiel As Object, Optional Spieler As Integer = 0, Optional Gegner As Integer = 3, Optional Helfer As Action = Nothing) As Object
+    Function Spielen(Spiel As Object, Optional Spieler As Integer = 0, Optional Gegner As Integer = 3, Optional Helfer As Action = Nothing, Optional Antworten As Action = Nothing) As Object
         Spiel.Spieler = Spieler
         Spiel.Gegner = Gegner
         For i = 1 To 15
@@ -96,7 +99,7 @@ Module Spielhilfe
                 Spiel.Ausgeschieden(i) = True
             Next
         End If
-        Zeigen(Spiel, Helfer)
+        Zeigen(Spiel, Helfer, Antworten)
         Assert.InRange(CInt(Spiel.Gewinner), 1, Spieler + Gegner)
         Assert.True(Spiel.SpielZeit >= 0)
         Return Spiel
